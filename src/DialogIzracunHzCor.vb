@@ -81,6 +81,14 @@ Public Class DialogIzracunHzCor
 
     End Sub
 
+    Private Sub ButtonKopirajHzTxt_Click(sender As Object, e As EventArgs) Handles ButtonKopirajHzTxt.Click
+        Clipboard.SetText(MaskedTextBoxHzNovDms.Text)
+    End Sub
+
+    Private Sub ButtonKopirajHzGsi_Click(sender As Object, e As EventArgs) Handles ButtonKopirajHzGsi.Click
+        Clipboard.SetText(MaskedTextBoxGsiHzNov.Text)
+    End Sub
+
     ' Podprogram za preračunavanje GSI v format nazaj
     Private Sub ButtonUpGsi_Click(sender As Object, e As EventArgs) Handles ButtonUpGsi.Click
         ' The last eight digits of the record hold DDDMMSS plus one more digit, so dividing by

@@ -267,17 +267,17 @@ Public Class Form1
     Public Sub PripraviDatotekoGsi()
         If OpenFileDialogTocke.ShowDialog = Windows.Forms.DialogResult.OK Then
             RichTextBox1.Clear()
+            streamLines = 0
             Dim reader As IO.StreamReader
             reader = New IO.StreamReader(OpenFileDialogTocke.FileName)
             Do While Not reader.EndOfStream
                 streamLines += 1
                 ' Space, semicolon and tab separate fields, and a comma is read as the decimal
-                ' point. Two separators in a row leave an empty field and shift E, N and H to the
-                ' wrong index.
-                Dim tock() As String = reader.ReadLine.Replace(" ", vbTab).Replace(";", vbTab).Replace(",", ".").Split(vbTab)
+                ' point. A run of separators counts as one.
+                Dim tock() As String = reader.ReadLine.Replace(" ", vbTab).Replace(";", vbTab).Replace(",", ".").Split(vbTab.ToCharArray, StringSplitOptions.RemoveEmptyEntries)
                 ' The id is padded to 16 characters: block 2 with id P12 gives
-                ' "*110002+0000000000000P12 ". The block number continues from streamLines, which
-                ' is not reset here.
+                ' "*110002+0000000000000P12 ". The block number is the line's number in the point
+                ' list.
                 Dim tockId As String = "*11" & Format(streamLines, "0000") & "+" & tock(0).PadLeft(16, "0") & " "   'To je stevilka točke
                 ' Values are multiplied by 1000 and padded to 16 digits: 1234.567 →
                 ' "81..00+0000000001234567".
@@ -581,9 +581,9 @@ Public Class Form1
                         vrednostVr = ""
                     End If
                     ' Format uses the current culture's decimal separator; with "Pika" commas are
-                    ' turned into dots.
+                    ' turned into dots, except in the point id.
                     If My.Settings.DecimalnoLocilo = "Pika" Then
-                        If kodaVr IsNot "11" Then
+                        If kodaVr <> "11" Then
                             vrednostVr = vrednostVr.ToString.Replace(",", ".")
                         End If
                     End If
@@ -619,6 +619,11 @@ Public Class Form1
 
         RichTextBox1.Clear()
         RichTextBox1.BackColor = Color.PaleTurquoise
+        ' The extents start afresh with each listing.
+        kooEMin = 0
+        kooEMax = 0
+        kooNMin = 0
+        kooNMax = 0
         Dim iStation As Integer = 0
         Dim iF41 As Integer = 0
         Dim reader As IO.StreamReader
@@ -1001,7 +1006,7 @@ Public Class Form1
         Dim newVerzija As String = ""
         ' The version file goes to the working directory and is deleted after reading. Only its
         ' last line is kept.
-        My.Computer.Network.DownloadFile("https://updates.example/tps1100-convert/raw/branch/main/version.txt", "version.txt")
+        My.Computer.Network.DownloadFile(My.Settings.PosodobitevNaslov & "/raw/branch/main/version.txt", "version.txt")
         Dim reader As IO.StreamReader
         reader = New IO.StreamReader("version.txt")
         Do While Not reader.EndOfStream
@@ -1024,7 +1029,7 @@ Public Class Form1
             Dim caption = "Preverjanje posodobitev"
             Dim respond = MsgBoxStyle.YesNo
             If MsgBox(msgText, respond, caption) = vbYes Then
-                Process.Start("https://updates.example/tps1100-convert/releases")
+                Process.Start(My.Settings.PosodobitevNaslov & "/releases")
             End If
         End If
     End Sub

@@ -5,10 +5,9 @@ Public Class Form2
     Public DatotekaSpemembe As Boolean = False
 
     ''' <summary>
-    ''' Handles Activated, so this runs every time the window regains focus, not once. Each run
-    ''' rereads the file from disk, replacing whatever is in the editor.
+    ''' Reads the current job from disk each time the editor opens; edits stay while it is open.
     ''' </summary>
-    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles Me.Load
         Form1.Hide()
         RichTextBoxEdit.Clear()
         Dim streamline As Integer = 0
@@ -63,7 +62,7 @@ Public Class Form2
         DatotekaSpemembe = True
     End Sub
 
-    Private Sub BtnShraniF2_Click(sender As Object, e As EventArgs) Handles BtnShraniF2.Click
+    Private Sub BtnShraniF2_Click(sender As Object, e As EventArgs) Handles BtnShraniF2.Click, ShraniToolStripMenuItem.Click
         ' PlainText writes the text without RTF markup, so the output stays a line-based text
         ' file.
         RichTextBoxEdit.SaveFile(My.Settings.ZadnjaMapa & "\" & My.Settings.Datoteka, RichTextBoxStreamType.PlainText)
@@ -162,7 +161,7 @@ Public Class Form2
         RichTextBoxEdit.Undo()
     End Sub
 
-    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
+    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click, ZapriToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -242,5 +241,16 @@ Public Class Form2
 
     Private Sub IzračunMeritveStMerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IzračunMeritveStMerToolStripMenuItem.Click
         FormIzracunMeasure.Show()
+    End Sub
+
+    Private Sub IzračunOrientacijeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IzračunOrientacijeToolStripMenuItem.Click
+        DialogIzracunHzCor.Show()
+    End Sub
+
+    Private Sub ShraniKotToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShraniKotToolStripMenuItem.Click
+        If SaveFileDialog2.ShowDialog = Windows.Forms.DialogResult.OK Then
+            RichTextBoxEdit.SaveFile(SaveFileDialog2.FileName, RichTextBoxStreamType.PlainText)
+            ToolStripStatusLabel1.Text = "Shranjeno: " & SaveFileDialog2.FileName.ToString
+        End If
     End Sub
 End Class

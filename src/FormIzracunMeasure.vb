@@ -50,9 +50,9 @@ Public Class FormIzracunMeasure
         Dim dN = merN - stnN
         Dim faktor
         ' Scales the longer side to 120 px so the line stays inside the 240 px box drawn around
-        ' the centre (130,130). For example, dE=30 and dN=10 give faktor=4, so the line ends at
-        ' (250,170).
-        If dE > dN Then faktor = 120 / dE Else faktor = 120 / dN
+        ' the centre (130,130), north up. For example, dE=-30 and dN=10 give faktor=4, so the
+        ' line ends at (10,90).
+        If Math.Abs(dE) > Math.Abs(dN) Then faktor = 120 / Math.Abs(dE) Else faktor = 120 / Math.Abs(dN)
         Dim iE = dE * faktor
         Dim [iN] = dN * faktor
         Dim gE As Single
@@ -60,9 +60,7 @@ Public Class FormIzracunMeasure
         Dim fromX As Single = 130
         Dim fromY As Single = 130
         gE = iE + 130
-        gN = [iN] + 130
-        tbGsiOut.Text = "dE=" & dE.ToString & " dN=" & dN.ToString & " / " & "f=" & faktor.ToString & " / " &
-        "iE=" & iE.ToString & " iN=" & [iN].ToString & " gE=" & gE.ToString & " gN=" & gN.ToString
+        gN = 130 - [iN]
 
         g.DrawLine(Pens.DarkBlue, New Point(CInt(fromX), CInt(fromY)), New Point(CInt(gE), CInt(gN)))
         g.DrawRectangle(Pens.Gray, 10, 10, 240, 240)
@@ -82,6 +80,51 @@ Public Class FormIzracunMeasure
         merPriz = cbPrizma.Text.ToString
         merPrCons = CDbl(tbMerPrCons.Text)
         PrikazGrafike()
+
+        ' Hz clockwise from north, V the zenith angle, dH (dVis) from the instrument to the reflector.
+        Dim dE As Double = merE - stnE
+        Dim dN As Double = merN - stnN
+        Dim Hz As Double = Math.Atan2(dE, dN) * 180 / Math.PI
+        If Hz < 0 Then Hz += 360
+        Dim Dhor As Double = Math.Sqrt(dE * dE + dN * dN)
+        Dim dVis As Double = (merH + merHpriz) - (stnH + stnHinst)
+        Dim Ds As Double = Math.Sqrt(Dhor * Dhor + dVis * dVis)
+        Dim V As Double = 90 - Math.Atan2(dVis, Dhor) * 180 / Math.PI
+        LabelIzrHz.Text = Format(KotDms(Hz), "0.0000")
+        LabelIzrV.Text = Format(KotDms(V), "0.0000")
+        LabelIzrDs.Text = Format(Ds, "0.000")
+        LabelIzrDh.Text = Format(Dhor, "0.000")
+        LabelIzrDhVis.Text = Format(dVis, "0.000")
+
+        ' One GSI-16 line in the word order of a measured point: PtID, Hz, V, SD, HD, RefHt,
+        ' PrCons, HtDif, E, N, H.
+        tbGsiOut.Text = "*110000+" & merIme.PadLeft(16, "0") & " " & BesedaGsi("21.324", KotDms(Hz) * 100000) & BesedaGsi("22.324", KotDms(V) * 100000) &
+            BesedaGsi("31..00", Ds * 1000) & BesedaGsi("32..00", Dhor * 1000) & BesedaGsi("87..10", merHpriz * 1000) & BesedaGsi("58..16", merPrCons * 10000) &
+            BesedaGsi("33..00", dVis * 1000) & BesedaGsi("81..00", merE * 1000) & BesedaGsi("82..00", merN * 1000) & BesedaGsi("83..00", merH * 1000)
+    End Sub
+
+    ''' <summary>
+    ''' Degrees as D.MMSS, the seconds rounded as DialogIzracunHzCor rounds them: 36.8699 gives
+    ''' 36.5212.
+    ''' </summary>
+    Function KotDms(kot As Double) As Double
+        Dim stopinje As Double = Int(kot)
+        Dim minute As Double = Int((kot - stopinje) * 60)
+        Dim sekunde As Double = Math.Round(((kot - stopinje) * 60 - minute) * 60)
+        Return stopinje + minute / 100 + sekunde / 10000
+    End Function
+
+    ''' <summary>A GSI-16 word: code and info, sign and 16 digits of the whole value.</summary>
+    Function BesedaGsi(koda As String, vrednost As Double) As String
+        Return koda & If(vrednost < 0, "-", "+") & Format(Math.Abs(vrednost), "0000000000000000") & " "
+    End Function
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' Like the editor's own Vstavi: the line goes in front of the caret's line, and the
+        ' editor's TextChanged marks the file as changed.
+        Form2.RichTextBoxEdit.SelectionStart = Form2.RichTextBoxEdit.GetFirstCharIndexOfCurrentLine()
+        Form2.RichTextBoxEdit.SelectionLength = 0
+        Form2.RichTextBoxEdit.SelectedText = tbGsiOut.Text & vbCrLf
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click

@@ -273,6 +273,16 @@ Namespace My
                 Me("ProjektMapa") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/tps1100-convert")> _
+        Public Property PosodobitevNaslov() As String
+            Get
+                Return CType(Me("PosodobitevNaslov"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("PosodobitevNaslov") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

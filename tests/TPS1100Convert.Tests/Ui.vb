@@ -7,9 +7,26 @@ Imports System.Threading
 Friend Module Ui
     Private okno As Form
 
+    ''' <summary>The program's default form instances (My.Forms) of the UI thread.</summary>
+    Public Property Okna As Global.TPS1100_Convert.My.MyProject.MyForms
+    Public ReadOnly Property Nastavitve As Global.TPS1100_Convert.My.MySettings = Global.TPS1100_Convert.My.MySettings.Default
+    ''' <summary>The program's folder: the default project's jobs lie in "Virtualna Kartica/GSI".</summary>
+    Public ReadOnly Property Mapa As String = AppDomain.CurrentDomain.BaseDirectory
+
     Private Sub ZacniNit()
+        ' Each run starts from the settings' defaults (the test host keeps what an earlier run
+        ' saved), and Form1_Load writes the codes file from them.
+        For Each nastavitev As Configuration.SettingsProperty In Nastavitve.Properties
+            If nastavitev.PropertyType Is GetType(Integer) Then
+                Nastavitve(nastavitev.Name) = CInt(Val(nastavitev.DefaultValue))
+            Else
+                Nastavitve(nastavitev.Name) = nastavitev.DefaultValue
+            End If
+        Next
+        File.Delete("tps1100_kode.txt")
         Dim pripravljen As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
+                                Okna = Global.TPS1100_Convert.My.MyProject.Forms
                                 okno = New Form()
                                 Dim rocaj = okno.Handle
                                 pripravljen.Set()
@@ -24,7 +41,7 @@ Friend Module Ui
     ''' <summary>Runs the work on the UI thread and passes on what it throws.</summary>
     Public Sub Run(delo As Action)
         Dim napaka As Exception = Nothing
-        If okno Is Nothing Then ZacniNit()
+        If okno Is Nothing OrElse okno.IsDisposed Then ZacniNit()
         okno.Invoke(Sub()
                         Try
                             delo()
@@ -50,5 +67,39 @@ Friend Module Ui
                                  Next
                              End Sub
         ura.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the test job into the default project and loads it as DialogJobOdpri does; returns
+    ''' its path.
+    ''' </summary>
+    Public Function NaloziJob() As String
+        Dim job As String = Path.Combine(Mapa, "Virtualna Kartica", "GSI", "JOB1.GSI")
+        Directory.CreateDirectory(Path.GetDirectoryName(job))
+        File.Copy(Path.Combine(Mapa, "Data", "JOB1.GSI"), job, True)
+        Run(Sub() Okna.Form1.Show())
+        Run(Sub()
+                Okna.Form1.datJob = job
+                Okna.Form1.NaloziGsiJob()
+            End Sub)
+        Return job
+    End Function
+
+    ''' <summary>Answers the next message box with the button of that text.</summary>
+    Public Sub Sporocilo(gumb As String, Optional besedilo As Text.StringBuilder = Nothing)
+        Odgovori(Function(f) f.GetType().Name = "MessageBoxForm",
+                 Sub(f)
+                     besedilo?.Append(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                     f.Controls.OfType(Of Button)().First(Function(b) b.Text = gumb).PerformClick()
+                 End Sub)
+    End Sub
+
+    ''' <summary>Answers the next open or save file dialog with the full path of a file.</summary>
+    Public Sub Datoteka(pot As String)
+        Odgovori(Function(f) f.GetType().Name = "DialogForm",
+                 Sub(f)
+                     f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = pot
+                     f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                 End Sub)
     End Sub
 End Module
