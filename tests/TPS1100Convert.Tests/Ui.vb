@@ -6,6 +6,7 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ui
     Private okno As Form
+    Private nit As Thread
 
     ''' <summary>The program's default form instances (My.Forms) of the UI thread.</summary>
     Public Property Okna As Global.TPS1100_Convert.My.MyProject.MyForms
@@ -25,23 +26,23 @@ Friend Module Ui
         Next
         File.Delete("tps1100_kode.txt")
         Dim pripravljen As New ManualResetEvent(False)
-        Dim t As New Thread(Sub()
+        nit = New Thread(Sub()
                                 Okna = Global.TPS1100_Convert.My.MyProject.Forms
                                 okno = New Form()
                                 Dim rocaj = okno.Handle
                                 pripravljen.Set()
                                 Application.Run()
                             End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.IsBackground = True
-        t.Start()
+        nit.SetApartmentState(ApartmentState.STA)
+        nit.IsBackground = True
+        nit.Start()
         pripravljen.WaitOne()
     End Sub
 
     ''' <summary>Runs the work on the UI thread and passes on what it throws.</summary>
     Public Sub Run(delo As Action)
         Dim napaka As Exception = Nothing
-        If okno Is Nothing OrElse okno.IsDisposed Then ZacniNit()
+        If nit Is Nothing OrElse Not nit.IsAlive Then ZacniNit()
         okno.Invoke(Sub()
                         Try
                             delo()
@@ -85,14 +86,46 @@ Friend Module Ui
         Return job
     End Function
 
-    ''' <summary>Answers the next message box with the button of that text.</summary>
-    Public Sub Sporocilo(gumb As String, Optional besedilo As Text.StringBuilder = Nothing)
+    ''' <summary>
+    ''' Answers the next message boxes, one button each, and adds their texts to besedilo.
+    ''' </summary>
+    Public Sub Sporocilo(besedilo As Text.StringBuilder, ParamArray gumbi() As String)
         Odgovori(Function(f) f.GetType().Name = "MessageBoxForm",
                  Sub(f)
-                     besedilo?.Append(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
-                     f.Controls.OfType(Of Button)().First(Function(b) b.Text = gumb).PerformClick()
+                     besedilo.AppendLine(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                     f.Controls.OfType(Of Button)().First(Function(b) b.Text = gumbi(0)).PerformClick()
+                     If gumbi.Length > 1 Then Sporocilo(besedilo, gumbi.Skip(1).ToArray)
                  End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Points the stand-ins in stubs/ at a new log and returns a reader that waits for what they
+    ''' write there.
+    ''' </summary>
+    Public Function Zapisnik() As Func(Of String)
+        Dim dnevnik As String = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("TPS1100_STUBS_LOG", dnevnik)
+        Return Function()
+                   Dim rok As Date = Now.AddSeconds(15)
+                   Do While New FileInfo(dnevnik).Length = 0 AndAlso Now < rok
+                       Thread.Sleep(100)
+                   Loop
+                   Return File.ReadAllText(dnevnik)
+               End Function
+    End Function
+
+    ''' <summary>A new empty folder in the temporary folder.</summary>
+    Public Function NovaMapa() As String
+        Dim mapa As String = Path.Combine(Path.GetTempPath(), "tps1100_" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(mapa)
+        Return mapa
+    End Function
+
+    Public ReadOnly Property Tece As Boolean
+        Get
+            Return nit IsNot Nothing AndAlso nit.IsAlive
+        End Get
+    End Property
 
     ''' <summary>Answers the next open or save file dialog with the full path of a file.</summary>
     Public Sub Datoteka(pot As String)
