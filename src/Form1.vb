@@ -49,6 +49,13 @@ Public Class Form1
 
         NaloziNast()
 
+        PrikaziProjekt()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the current project in ToolStripLabel2; FormGsiJobs calls it after a choice.
+    ''' </summary>
+    Public Sub PrikaziProjekt()
         ToolStripLabel2.Text = My.Settings.Projekt
         ' The virtual card project gets the card icon; any other project gets the folder icon.
         If ToolStripLabel2.Text = "Virtualna Kartica" Then

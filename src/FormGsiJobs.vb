@@ -32,21 +32,18 @@ Public Class FormGsiJobs
     End Sub
 
     ''' <summary>
-    ''' Makes the selected project the current one and shows it in the main window as Form1_Load
-    ''' does.
+    ''' Makes the selected project the current one and shows it in the main window.
     ''' </summary>
     Private Sub ButtonIzberi_Click(sender As Object, e As EventArgs) Handles ButtonIzberi.Click, ListBoxProjekti.DoubleClick
         If ListBoxProjekti.SelectedItem Is Nothing Then Exit Sub
         My.Settings.Projekt = ListBoxProjekti.SelectedItem.ToString
         If My.Settings.Projekt = "Virtualna Kartica" Then
             My.Settings.ProjektMapa = "Virtualna Kartica\GSI"
-            Form1.ToolStripLabel2.Image = My.Resources.icons8_micro_sd_50
         Else
             My.Settings.ProjektMapa = "Projekti\" & My.Settings.Projekt
-            Form1.ToolStripLabel2.Image = My.Resources.icons8_browse_folder_50_2
         End If
         My.Settings.Save()
-        Form1.ToolStripLabel2.Text = My.Settings.Projekt
+        Form1.PrikaziProjekt()
         Me.Close()
     End Sub
 
