@@ -24,22 +24,31 @@ Public Class JobiTest
         Assert.Equal("Virtualna Kartica\GSI", Nastavitve.ProjektMapa)
     End Sub
 
+    ''' <summary>The chosen job is loaded by OK and, in a second run, by a double-click.</summary>
     <Fact>
     Public Sub OdpriJobNaloziIzbranJob()
-        Ui.NaloziJob()
+        Dim job2 As String = Path.Combine(Path.GetDirectoryName(Ui.NaloziJob()), "JOB2.GSI")
+        File.WriteAllText(job2, "*410099+0000000000000099 " & vbCrLf)
         Dim besedilo As String = ""
         Ui.Run(Sub()
                    Okna.Form1.tsbConvert.PerformClick()
-                   Ui.Odgovori(Function(f) TypeOf f Is DialogJobOdpri,
-                               Sub(f)
-                                   Dim dialog As DialogJobOdpri = CType(f, DialogJobOdpri)
-                                   dialog.ListView1.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "JOB1.GSI").Selected = True
-                                   dialog.OK_Button.PerformClick()
-                               End Sub)
-                   Okna.Form1.ToolStripButton2.PerformClick()
-                   besedilo = Okna.Form1.RichTextBox1.Text
+                   For Each ime As String In {"JOB1.GSI", "JOB2.GSI"}
+                       Ui.Odgovori(Function(f) TypeOf f Is DialogJobOdpri,
+                                   Sub(f)
+                                       Dim dialog As DialogJobOdpri = CType(f, DialogJobOdpri)
+                                       dialog.ListView1.Items.Cast(Of ListViewItem).First(Function(i) i.Text = ime).Selected = True
+                                       If ime = "JOB1.GSI" Then
+                                           dialog.OK_Button.PerformClick()
+                                       Else
+                                           GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog.ListView1, {EventArgs.Empty})
+                                       End If
+                                   End Sub)
+                       Okna.Form1.ToolStripButton2.PerformClick()
+                       besedilo &= Okna.Form1.RichTextBox1.Text.Substring(0, 7)
+                   Next
                End Sub)
-        Assert.StartsWith("*410001+0000000000000001 71....", besedilo)
+        File.Delete(job2)
+        Assert.Equal("*410001*410099", besedilo)
     End Sub
 
     <Fact>

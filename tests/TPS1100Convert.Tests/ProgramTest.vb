@@ -2,7 +2,7 @@
 Public Class ProgramTest
     ''' <summary>
     ''' Separator, decimal sign, a code and the log file changed and kept in tps1100_kode.txt on
-    ''' closing; the codes exported, imported and reset on the way.
+    ''' closing; the codes exported, imported and reset on the way; a font chosen and applied.
     ''' </summary>
     <Fact>
     Public Sub NastavitveShraniKodeObZapiranju()
@@ -12,6 +12,7 @@ Public Class ProgramTest
         Dim dnevnik As String = Path.Combine(mapa, "zapisnik.txt")
         File.WriteAllText(uvoz, "KodaMeas = 97" & vbCrLf & "brez enačaja" & vbCrLf)
         Dim kode As String = ""
+        Dim pisava As String = ""
         Ui.Run(Sub()
                    Okna.Form1.Show()
                    Ui.Odgovori(Function(f) TypeOf f Is FormNastavitve,
@@ -29,9 +30,22 @@ Public Class ProgramTest
                                    nastavitve.TextBoxMeas.Text = "95"
                                    Ui.Datoteka(dnevnik)
                                    nastavitve.ButtonOdpriLog.PerformClick()
+                                   Ui.Odgovori(Function(d) d.Text = "Font",
+                                               Sub(d)
+                                                   ' Mono's font dialog: the size list first, the font list last.
+                                                   Dim seznami = d.Controls.OfType(Of ListBox)()
+                                                   pisava = seznami.Last().Items.Cast(Of String).First(Function(i) i <> Ui.Nastavitve.Pisava)
+                                                   seznami.Last().SelectedItem = pisava
+                                                   seznami.First().SelectedItem = "11"
+                                                   pisava &= " / 11"
+                                                   d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                               End Sub)
+                                   nastavitve.ButtonFont.PerformClick()
+                                   pisava &= "|" & nastavitve.LabelFontInfo.Text
                                    nastavitve.ButtonShraniZapri.PerformClick()
                                End Sub)
                    Okna.Form1.OdpriGSIToolStripMenuItem.PerformClick()
+                   pisava &= "|" & Okna.Form1.RichTextBox1.Font.Name & " / " & Okna.Form1.RichTextBox1.Font.Size
                End Sub)
         Dim datoteka As String = File.ReadAllText("tps1100_kode.txt")
         Ui.Run(Sub()
@@ -44,6 +58,8 @@ Public Class ProgramTest
         Assert.StartsWith("DecimalnoLocilo = Vejica" & vbCrLf & "StolpciTab = 1" & vbCrLf, datoteka)
         Assert.Contains("KodaMeas = 95" & vbCrLf, datoteka)
         Assert.Equal(dnevnik, Okna.Form1.DatotekaLogfile)
+        Dim izbrana As String = pisava.Split("|"c)(0)
+        Assert.Equal(izbrana & "|" & izbrana & "|" & izbrana, pisava)
     End Sub
 
     ''' <summary>

@@ -25,6 +25,8 @@ Friend Module Ui
             End If
         Next
         File.Delete("tps1100_kode.txt")
+        ' Mono's file dialogs open in the folder they last showed; one deleted since then stops them.
+        File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), ".mono", "mwf_config"))
         Dim pripravljen As New ManualResetEvent(False)
         nit = New Thread(Sub()
                                 Okna = Global.TPS1100_Convert.My.MyProject.Forms
