@@ -44,10 +44,7 @@ Public Class PretvorbeTest
     Private Sub EnaTocka()
         Dim job As String = Path.Combine(Ui.Mapa, "Virtualna Kartica", "GSI", "ENA.GSI")
         File.WriteAllText(job, "*410001+0000000000000090 " & vbCrLf & "*110002+00000000000000P9 81..00+0000000000010000 82..00+0000000000020000 83..00+0000000000003000 " & vbCrLf)
-        Ui.Run(Sub()
-                   Okna.Form1.datJob = job
-                   Okna.Form1.NaloziGsiJob()
-               End Sub)
+        Ui.NaloziJob(job)
     End Sub
 
     <Fact>

@@ -73,20 +73,25 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Puts the test job into the default project and loads it as DialogJobOdpri does; returns
+    ''' Puts the test job into the default project and loads it; returns
     ''' its path.
     ''' </summary>
     Public Function NaloziJob() As String
         Dim job As String = Path.Combine(Mapa, "Virtualna Kartica", "GSI", "JOB1.GSI")
         Directory.CreateDirectory(Path.GetDirectoryName(job))
         File.Copy(Path.Combine(Mapa, "Data", "JOB1.GSI"), job, True)
+        NaloziJob(job)
+        Return job
+    End Function
+
+    ''' <summary>Loads a job as DialogJobOdpri does.</summary>
+    Public Sub NaloziJob(job As String)
         Run(Sub() Okna.Form1.Show())
         Run(Sub()
                 Okna.Form1.datJob = job
                 Okna.Form1.NaloziGsiJob()
             End Sub)
-        Return job
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Answers the next message boxes, one button each, and adds their texts to besedilo.

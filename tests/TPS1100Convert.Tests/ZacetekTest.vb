@@ -5,8 +5,7 @@ Public Class ZacetekTest
     ''' </summary>
     <Fact>
     Public Sub ProgramZapiseKodeIzNastavitev()
-        Dim mapa As String = Path.Combine(Path.GetTempPath(), "tps1100_zacetek_" & Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(mapa)
+        Dim mapa As String = Ui.NovaMapa()
         Dim kode As String = Path.Combine(mapa, "tps1100_kode.txt")
         Dim zagon As New ProcessStartInfo("mono", """" & Path.GetFullPath("TPS1100Convert.exe") & """") With {.WorkingDirectory = mapa, .UseShellExecute = False}
         Using program As Process = Process.Start(zagon)
