@@ -626,11 +626,12 @@ Public Class Form1
 
         RichTextBox1.Clear()
         RichTextBox1.BackColor = Color.PaleTurquoise
-        ' The extents start afresh with each listing.
-        kooEMin = 0
-        kooEMax = 0
-        kooNMin = 0
-        kooNMax = 0
+        ' The extents start afresh with each listing; NaN stands for "not set yet", as 0 is a real
+        ' coordinate.
+        kooEMin = Double.NaN
+        kooEMax = Double.NaN
+        kooNMin = Double.NaN
+        kooNMax = Double.NaN
         Dim iStation As Integer = 0
         Dim iF41 As Integer = 0
         Dim reader As IO.StreamReader
@@ -697,12 +698,12 @@ Public Class Form1
                             vrednostVr = vrednostVr.ToString.Replace(",", ".")
                         End If
                         'koo min/max
-                        If kooEMax = Nothing Then
+                        If Double.IsNaN(kooEMax) Then
                             kooEMax = tmpd
                         ElseIf kooEMax < tmpd Then
                             kooEMax = tmpd
                         End If
-                        If kooEMin = Nothing Then
+                        If Double.IsNaN(kooEMin) Then
                             kooEMin = tmpd
                         ElseIf kooEMin > tmpd Then
                             kooEMin = tmpd
@@ -716,12 +717,12 @@ Public Class Form1
                         End If
                         'N
                         'koo min/max
-                        If kooNMax = Nothing Then
+                        If Double.IsNaN(kooNMax) Then
                             kooNMax = tmpd
                         ElseIf kooNMax < tmpd Then
                             kooNMax = tmpd
                         End If
-                        If kooNMin = Nothing Then
+                        If Double.IsNaN(kooNMin) Then
                             kooNMin = tmpd
                         ElseIf kooNMin > tmpd Then
                             kooNMin = tmpd
@@ -748,12 +749,12 @@ Public Class Form1
                             vrednostVr = vrednostVr.ToString.Replace(",", ".")
                         End If
                         'koo min/max
-                        If kooEMax = Nothing Then
+                        If Double.IsNaN(kooEMax) Then
                             kooEMax = tmpd
                         ElseIf kooEMax < tmpd Then
                             kooEMax = tmpd
                         End If
-                        If kooEMin = Nothing Then
+                        If Double.IsNaN(kooEMin) Then
                             kooEMin = tmpd
                         ElseIf kooEMin > tmpd Then
                             kooEMin = tmpd
@@ -767,12 +768,12 @@ Public Class Form1
                         End If
                         'N
                         'koo min/max
-                        If kooNMax = Nothing Then
+                        If Double.IsNaN(kooNMax) Then
                             kooNMax = tmpd
                         ElseIf kooNMax < tmpd Then
                             kooNMax = tmpd
                         End If
-                        If kooNMin = Nothing Then
+                        If Double.IsNaN(kooNMin) Then
                             kooNMin = tmpd
                         ElseIf kooNMin > tmpd Then
                             kooNMin = tmpd

@@ -39,11 +39,22 @@ Public Class PretvorbeTest
         EnaTocka()
         Izpis(Function() Okna.Form1.tsbPointsOnly)
         Assert.Equal({10, 10, 20, 20}, {Okna.Form1.kooEMin, Okna.Form1.kooEMax, Okna.Form1.kooNMin, Okna.Form1.kooNMax})
+        ' A station at E 0, N 0 counts: 0 is a coordinate, not "not set yet".
+        NaloziVrstice("NIC.GSI", "*410001+0000000000000010 ", "*110002+0000000000000ST0 84..10+0000000000000000 85..10+0000000000000000 86..10+0000000000100000 ",
+                      "*410003+0000000000000090 ", "*110004+00000000000000A1 81..00+0000000000010000 82..00+0000000000005000 83..00+0000000000100000 ",
+                      "*110005+00000000000000A2 81..00+0000000000030000 82..00+0000000000020000 83..00+0000000000100000 ")
+        Izpis(Function() Okna.Form1.tsbPointsOnly)
+        Assert.Equal({0, 30, 0, 20}, {Okna.Form1.kooEMin, Okna.Form1.kooEMax, Okna.Form1.kooNMin, Okna.Form1.kooNMax})
+        Assert.Equal(1000 / 30, Okna.Form1.kooFaktor)
     End Sub
 
     Private Sub EnaTocka()
-        Dim job As String = Path.Combine(Ui.Mapa, "Virtualna Kartica", "GSI", "ENA.GSI")
-        File.WriteAllText(job, "*410001+0000000000000090 " & vbCrLf & "*110002+00000000000000P9 81..00+0000000000010000 82..00+0000000000020000 83..00+0000000000003000 " & vbCrLf)
+        NaloziVrstice("ENA.GSI", "*410001+0000000000000090 ", "*110002+00000000000000P9 81..00+0000000000010000 82..00+0000000000020000 83..00+0000000000003000 ")
+    End Sub
+
+    Private Sub NaloziVrstice(ime As String, ParamArray vrstice() As String)
+        Dim job As String = Path.Combine(Ui.Mapa, "Virtualna Kartica", "GSI", ime)
+        File.WriteAllLines(job, vrstice)
         Ui.NaloziJob(job)
     End Sub
 
