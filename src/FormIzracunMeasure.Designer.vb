@@ -393,10 +393,10 @@ Partial Class FormIzracunMeasure
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
         Me.TableLayoutPanel2.Controls.Add(Me.LabelIzrHz, 0, 1)
-        Me.TableLayoutPanel2.Controls.Add(Me.LabelIzrDs, 0, 1)
-        Me.TableLayoutPanel2.Controls.Add(Me.LabelIzrV, 0, 1)
-        Me.TableLayoutPanel2.Controls.Add(Me.LabelIzrDhVis, 0, 1)
-        Me.TableLayoutPanel2.Controls.Add(Me.LabelIzrDh, 0, 1)
+        Me.TableLayoutPanel2.Controls.Add(Me.LabelIzrDs, 2, 1)
+        Me.TableLayoutPanel2.Controls.Add(Me.LabelIzrV, 1, 1)
+        Me.TableLayoutPanel2.Controls.Add(Me.LabelIzrDhVis, 4, 1)
+        Me.TableLayoutPanel2.Controls.Add(Me.LabelIzrDh, 3, 1)
         Me.TableLayoutPanel2.Controls.Add(Me.Label14, 0, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.Label15, 1, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.Label16, 2, 0)
@@ -422,6 +422,7 @@ Partial Class FormIzracunMeasure
         Me.LabelIzrHz.TabIndex = 26
         Me.LabelIzrHz.Text = "LabelIzrHz"
         Me.LabelIzrHz.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelIzrHz.UseCompatibleTextRendering = True
         '
         'LabelIzrDs
         '
@@ -435,6 +436,7 @@ Partial Class FormIzracunMeasure
         Me.LabelIzrDs.TabIndex = 25
         Me.LabelIzrDs.Text = "LabelIzrDs"
         Me.LabelIzrDs.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelIzrDs.UseCompatibleTextRendering = True
         '
         'LabelIzrV
         '
@@ -448,6 +450,7 @@ Partial Class FormIzracunMeasure
         Me.LabelIzrV.TabIndex = 24
         Me.LabelIzrV.Text = "LabelIzrV"
         Me.LabelIzrV.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelIzrV.UseCompatibleTextRendering = True
         '
         'LabelIzrDhVis
         '
@@ -461,6 +464,7 @@ Partial Class FormIzracunMeasure
         Me.LabelIzrDhVis.TabIndex = 23
         Me.LabelIzrDhVis.Text = "LabelIzrDhVis"
         Me.LabelIzrDhVis.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelIzrDhVis.UseCompatibleTextRendering = True
         '
         'LabelIzrDh
         '
@@ -474,6 +478,7 @@ Partial Class FormIzracunMeasure
         Me.LabelIzrDh.TabIndex = 22
         Me.LabelIzrDh.Text = "LabelIzrDh"
         Me.LabelIzrDh.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelIzrDh.UseCompatibleTextRendering = True
         '
         'Label14
         '

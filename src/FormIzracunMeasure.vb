@@ -104,14 +104,12 @@ Public Class FormIzracunMeasure
     End Sub
 
     ''' <summary>
-    ''' Degrees as D.MMSS, the seconds rounded as DialogIzracunHzCor rounds them: 36.8699 gives
-    ''' 36.5212.
+    ''' Degrees as D.MMSS, rounded to whole seconds: 36.8699 gives 36.5212, and 59°59'59.76"
+    ''' gives 60.0000.
     ''' </summary>
     Function KotDms(kot As Double) As Double
-        Dim stopinje As Double = Int(kot)
-        Dim minute As Double = Int((kot - stopinje) * 60)
-        Dim sekunde As Double = Math.Round(((kot - stopinje) * 60 - minute) * 60)
-        Return stopinje + minute / 100 + sekunde / 10000
+        Dim sekunde As Double = Math.Round(kot * 3600)
+        Return Int(sekunde / 3600) + Int((sekunde Mod 3600) / 60) / 100 + (sekunde Mod 60) / 10000
     End Function
 
     ''' <summary>A GSI-16 word: code and info, sign and 16 digits of the whole value.</summary>

@@ -61,6 +61,8 @@ Public Class UrejanjeTest
         Ui.NaloziJob()
         Dim rezultati As String = ""
         Dim zapisnik As String = ""
+        Dim stolpci As Integer() = {}
+        Dim sestdeset As String = ""
         Ui.Run(Sub()
                    Ui.Odgovori(Function(f) TypeOf f Is Form2,
                                Sub(f)
@@ -74,6 +76,11 @@ Public Class UrejanjeTest
                                    rezultati = String.Join(" ", izracun.LabelIzrHz.Text, izracun.LabelIzrDh.Text, izracun.LabelIzrDhVis.Text, izracun.LabelIzrDs.Text, izracun.LabelIzrV.Text)
                                    urejevalnik.RichTextBoxEdit.SelectionStart = 0
                                    izracun.Button2.PerformClick()
+                                   stolpci = {izracun.LabelIzrHz, izracun.LabelIzrV, izracun.LabelIzrDs, izracun.LabelIzrDh, izracun.LabelIzrDhVis}.Select(Function(l) izracun.TableLayoutPanel2.GetColumn(l)).ToArray
+                                   ' 59°59'59.76" rounds up to 60°.
+                                   izracun.tbStnE.Text = "0" : izracun.tbStnN.Text = "0" : izracun.tbMerE.Text = "259.8" : izracun.tbMerN.Text = "149.996"
+                                   izracun.Button1.PerformClick()
+                                   sestdeset = izracun.LabelIzrHz.Text & " " & izracun.tbGsiOut.Text.Split(" "c)(1)
                                    izracun.Close()
                                    urejevalnik.BtnShraniF2.PerformClick()
                                    urejevalnik.ToolStripButton3.PerformClick()
@@ -83,6 +90,9 @@ Public Class UrejanjeTest
                    zapisnik = Okna.Form1.RichTextBox1.Text
                End Sub)
         Assert.Equal("36.5212 50.000 0.950 50.009 88.5441", rezultati)
+        ' Each result stands under its header: Hz, V, D (poš.), D (hor.), dH.
+        Assert.Equal({0, 1, 2, 3, 4}, stolpci)
+        Assert.Equal("60.0000 21.324+0000000006000000", sestdeset)
         Assert.Contains("P7 36.5212 88.5441 50.009 50.000 1.500 0.0000 0.950 130.000 140.000 301.000" & vbCrLf, zapisnik)
     End Sub
 
