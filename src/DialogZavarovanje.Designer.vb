@@ -50,6 +50,7 @@ Partial Class DialogZavarovanje
         'OK_Button
         '
         Me.OK_Button.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.OK_Button.Enabled = False
         Me.OK_Button.Location = New System.Drawing.Point(9, 8)
         Me.OK_Button.Name = "OK_Button"
         Me.OK_Button.Size = New System.Drawing.Size(86, 30)

@@ -24,6 +24,11 @@ Public Class DialogZavarovanje
         Me.Close()
     End Sub
 
+    Private Sub cbPgon_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbPgon.SelectedIndexChanged
+        ' Zavaruj starts disabled and is enabled only after a card has been selected.
+        OK_Button.Enabled = True
+    End Sub
+
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()

@@ -40,11 +40,13 @@ Public Class KarticaTest
         Directory.CreateDirectory(zavarovanja)
         Dim prej As String() = Directory.GetDirectories(zavarovanja)
         Dim sporocila As New Text.StringBuilder
+        Dim zavarujPrej As Boolean = True
         Ui.Run(Sub() Okna.Form1.Show())
         Ui.Run(Sub()
                    Ui.Odgovori(Function(f) TypeOf f Is DialogZavarovanje,
                                Sub(f)
                                    Dim dialog As DialogZavarovanje = CType(f, DialogZavarovanje)
+                                   zavarujPrej = dialog.OK_Button.Enabled
                                    dialog.cbPgon.Items.Add(kartica & "/")
                                    dialog.cbPgon.SelectedIndex = 0
                                    Ui.Sporocilo(sporocila, "OK")
@@ -52,6 +54,8 @@ Public Class KarticaTest
                                End Sub)
                    Okna.Form1.tsbPripravaZav.PerformClick()
                End Sub)
+        ' Zavaruj waits for a card to be chosen.
+        Assert.False(zavarujPrej)
         Dim nova As String = Directory.GetDirectories(zavarovanja).Except(prej).Single()
         Assert.Equal(File.ReadAllText(Path.Combine(kartica, "GSI", "JOB1.GSI")), File.ReadAllText(Path.Combine(nova, "GSI", "JOB1.GSI")))
         Assert.True(Directory.Exists(Path.Combine(nova, "LOG")))
