@@ -63,9 +63,9 @@ Public Class DialogIzracunHzCor
 
         ' izpis preračunanih Hz v DMS v textbox
         Dim HzMerDmsInt As Double = Int(test)
-        ' DMS is rebuilt from the shown six-decimal text: 30.258333 gives 30°, 15.5 minutes, so
-        ' 15' and 30".
-        Dim HzMerDms = (CDbl(test) - HzMerDmsInt) * 60
+        ' DMS is rebuilt from the shown six-decimal text, rounded to whole seconds: 30.258333
+        ' gives 30°, 15.5 minutes, so 15' and 30", and 10.333333 gives 10° 20' 00".
+        Dim HzMerDms = Math.Round((CDbl(test) - HzMerDmsInt) * 3600) / 60
         Dim HzMerDmsMin As Double = Int(HzMerDms)
         Dim HzMerDmsSec As Double = Format((HzMerDms - HzMerDmsMin) * 60, "00")
 

@@ -114,8 +114,13 @@ Public Class UrejanjeTest
                    hzCor.MaskedTextBoxGsiHz.Text = "21.324+0000000003015300"
                    hzCor.ButtonUpGsi.PerformClick()
                    izpis &= " " & hzCor.TextBox1.Text
+                   ' 10° 20' is 10.333333 in six decimals, just under 20 minutes.
+                   hzCor.TextBox1.Text = "10.2000"
+                   hzCor.TextBox2.Text = "0.0000"
+                   hzCor.ButtonIzr.PerformClick()
+                   izpis &= " " & hzCor.MaskedTextBoxHzNovDms.Text
                    hzCor.Close()
                End Sub)
-        Assert.Equal("350.258333 11.091667 11.0530 21.324+0000000001105300  30.1530", izpis)
+        Assert.Equal("350.258333 11.091667 11.0530 21.324+0000000001105300  30.1530 10.2000", izpis)
     End Sub
 End Class
