@@ -11,17 +11,18 @@ Public Class DialogIzracunHzCor
 
     Private Sub ButtonIzr_Click(sender As Object, e As EventArgs) Handles ButtonIzr.Click
         'pridobivanje integer dela in vstavljanje v stevec
-        Dim startHz As String() = Split(TextBox1.Text, ".")
-        ' The part after the dot is read as MMSS: two digits of minutes, the rest seconds. Text
-        ' with no dot has no startHz(1), and 30.153 reads as 15' 3", so seconds need both digits.
+        Dim startHz As String() = Split(TextBox1.Text.Replace(",", ".") & ".", ".")
+        ' The part after the point (or comma) is read as MMSS: two digits of minutes, the rest
+        ' seconds. The added "." gives text with no point an empty MMSS part, and Val reads an
+        ' empty part as 0. 30.153 reads as 15' 3", so seconds need both digits.
         ' Example: 30.1530 gives 30 + 15/60 + 30/3600 = 30.258333.
-        Dim DegHzInt As Double = startHz(0)
+        Dim DegHzInt As Double = Val(startHz(0))
 
         '(decimalke v minute) minute deljene s stopinjami
-        Dim DegHzDms As Double = Strings.Left(startHz(1), 2) / 60
+        Dim DegHzDms As Double = Val(Strings.Left(startHz(1), 2)) / 60
 
         '(decimalke v sekunde) sekunde deljene s stopinjami
-        Dim DegHzSec As Double = Mid(startHz(1), 3) / 3600
+        Dim DegHzSec As Double = Val(Mid(startHz(1), 3)) / 3600
 
         '(deg nov) preračunane stopinje = minute/60
         Dim DegHz As Double = DegHzInt + DegHzDms + DegHzSec
@@ -30,17 +31,18 @@ Public Class DialogIzracunHzCor
         MaskedTextBoxDegHz.Text = Format(DegHz, "0.000000").ToString
 
         'pridobivanje integer dela in vstavljanje v stevec
-        Dim corrHz As String() = Split(TextBox2.Text, ".")
-        Dim DegHzCorInt As Double = corrHz(0)
+        Dim corrHz As String() = Split(TextBox2.Text.Replace(",", ".") & ".", ".")
+        Dim DegHzCorInt As Double = Val(corrHz(0))
 
         '(decimalke v minute) minute deljene s stopinjami
-        Dim DegHzCorDms As Double = Strings.Left(corrHz(1).ToString, 2) / 60
+        Dim DegHzCorDms As Double = Val(Strings.Left(corrHz(1).ToString, 2)) / 60
 
         '(decimalke v sekunde) sekunde deljene s stopinjami
-        Dim DegHzCorSec As Double = Mid(corrHz(1), 3) / 3600
+        Dim DegHzCorSec As Double = Val(Mid(corrHz(1), 3)) / 3600
 
         '(deg nov) preračunane stopinje = minute/60
-        Dim DegHzCor As Double = DegHzCorInt + DegHzCorDms + DegHzCorSec
+        ' A negative correction (-0.3000 too) takes its minutes and seconds negative as well.
+        Dim DegHzCor As Double = DegHzCorInt + If(corrHz(0).Trim.StartsWith("-"), -1, 1) * (DegHzCorDms + DegHzCorSec)
 
         ' izpis preračunanih Hz stopinj pomaknjenih decimalnih mest na desno (spremembe ukazov sem naredil v podforma) v masketextbox
         MaskedTextBoxDegHzCor.Text = Format(DegHzCor, "0.000000").ToString
@@ -52,6 +54,10 @@ Public Class DialogIzracunHzCor
         If DegHzNov >= 360 Then
             ' One subtraction brings any sum below 720 back within a full circle.
             DegHzNov -= 360
+        End If
+        ' A negative correction can take the sum below 0; one addition brings it back.
+        If DegHzNov < 0 Then
+            DegHzNov += 360
         End If
 
         ' izpis preračunanih Hz oz. novih stopinj pomaknjenih decimalnih mest na desno (spremembe ukazov sem naredil v podforma) v masketextbox

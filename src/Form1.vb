@@ -286,13 +286,13 @@ Public Class Form1
                 ' "*110002+0000000000000P12 ". The block number is the line's number in the point
                 ' list.
                 Dim tockId As String = "*11" & Format(streamLines, "0000") & "+" & tock(0).PadLeft(16, "0") & " "   'To je stevilka točke
-                ' Values are multiplied by 1000 and padded to 16 digits: 1234.567 →
-                ' "81..00+0000000001234567".
-                Dim tockeE As Double = tock(1) * 1000
+                ' Values are read with the point whatever the culture (Val), multiplied by 1000 and
+                ' padded to 16 digits: 1234.567 → "81..00+0000000001234567".
+                Dim tockeE As Double = Val(tock(1)) * 1000
                 Dim tockaE As String = "81..00+" & Format(tockeE, "#0000000000000000") & " "   'N (e) S
-                Dim tockeN As Double = tock(2) * 1000
+                Dim tockeN As Double = Val(tock(2)) * 1000
                 Dim tockaN As String = "82..00+" & Format(tockeN, "#0000000000000000") & " "   'E (n) W
-                Dim tockeH As Double = tock(3) * 1000
+                Dim tockeH As Double = Val(tock(3)) * 1000
                 Dim tockaH As String = "83..00+" & Format(tockeH, "#0000000000000000") & " "   'H
                 RichTextBox1.AppendText(tockId & tockaE & tockaN & tockaH & vbCrLf)
             Loop

@@ -121,17 +121,17 @@ Public Class Form2
             ElseIf ComBoxKoda.SelectedIndex = 9 Then
                 Dim nameValueS As String = ToolStripTextBox1.Text.PadLeft(16, "0")
                 ' Metres are scaled by 1000 and then rounded to a whole number by Format. For
-                ' example, "1,555" becomes 1555, written as "0000000000001555". Non-numeric input
-                ' makes CDbl throw, and nothing here catches it.
-                Dim heightValue As Double = CDbl(ToolStripTextBox2.Text.Replace(",", ".")) * 1000
+                ' example, "1,555" becomes 1555, written as "0000000000001555". Val reads the value
+                ' with the point whatever the culture, and text that is no number as 0.
+                Dim heightValue As Double = Val(ToolStripTextBox2.Text.Replace(",", ".")) * 1000
                 SelectText = "*410000+" & My.Settings.KodaStojisce.PadLeft(16, "0") & " 71....+" & nameValueS.PadLeft(16, "0") & " 72....+" & Format(heightValue, "0000000000000000").ToString & " "
                 BtnShraniF2.Enabled = True
                 DatotekaSpemembe = True
             ElseIf ComBoxKoda.SelectedIndex = 10 Then
                 ' Both values are rounded to whole numbers by Format. For example, 20.4 becomes
                 ' "0000000000000020".
-                Dim tempValue As Double = CDbl(ToolStripTextBox3.Text.Replace(",", "."))
-                Dim pressValueS As Double = CDbl(ToolStripTextBox4.Text.Replace(",", "."))
+                Dim tempValue As Double = Val(ToolStripTextBox3.Text.Replace(",", "."))
+                Dim pressValueS As Double = Val(ToolStripTextBox4.Text.Replace(",", "."))
                 SelectText = "*410000+" & My.Settings.KodaStojisceInfo.PadLeft(16, "0") & " 71....+" & Format(tempValue, "0000000000000000").ToString & " 72....+" & Format(pressValueS, "0000000000000000").ToString & " "
                 BtnShraniF2.Enabled = True
                 DatotekaSpemembe = True
@@ -139,7 +139,7 @@ Public Class Form2
                 Dim nameValueS As String = ToolStripTextBox1.Text.PadLeft(16, "0")
                 ' The D.MMSS value is scaled by 100000. For example, "123.4530" becomes 12345300,
                 ' written as "0000000012345300".
-                Dim hzValueS As Double = CDbl(ToolStripTextBox5.Text.Replace(",", ".")) * 100000
+                Dim hzValueS As Double = Val(ToolStripTextBox5.Text.Replace(",", ".")) * 100000
                 SelectText = "*410000+" & My.Settings.KodaStojisceOri.PadLeft(16, "0") & " 71....+" & nameValueS.PadLeft(16, "0") & " 72....+" & Format(hzValueS, "0000000000000000").ToString & " "
                 BtnShraniF2.Enabled = True
                 DatotekaSpemembe = True

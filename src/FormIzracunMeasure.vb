@@ -53,6 +53,8 @@ Public Class FormIzracunMeasure
         ' the centre (130,130), north up. For example, dE=-30 and dN=10 give faktor=4, so the
         ' line ends at (10,90).
         If Math.Abs(dE) > Math.Abs(dN) Then faktor = 120 / Math.Abs(dE) Else faktor = 120 / Math.Abs(dN)
+        ' A point straight above or below the station (dE = dN = 0) has no line to draw.
+        If dE = 0 And dN = 0 Then faktor = 0
         Dim iE = dE * faktor
         Dim [iN] = dN * faktor
         Dim gE As Single
@@ -78,7 +80,9 @@ Public Class FormIzracunMeasure
         merH = CDbl(tbMerH.Text)
         merHpriz = CDbl(tbMerHpriz.Text)
         merPriz = cbPrizma.Text.ToString
-        merPrCons = CDbl(tbMerPrCons.Text)
+        ' The constants set above are written with a point, so the constant is read as the
+        ' editor reads its values: a comma counts as the point, whatever the culture.
+        merPrCons = Val(tbMerPrCons.Text.Replace(",", "."))
         PrikazGrafike()
 
         ' Hz clockwise from north, V the zenith angle, dH (dVis) from the instrument to the reflector.

@@ -67,8 +67,8 @@ Public Class JobiTest
     End Sub
 
     ''' <summary>
-    ''' Runs of separators count as one, and the blocks are numbered from 1 even after a job was
-    ''' loaded.
+    ''' Runs of separators count as one, the blocks are numbered from 1 even after a job was
+    ''' loaded, and a point or comma is the decimal sign under Slovene culture too.
     ''' </summary>
     <Fact>
     Public Sub UvoziTockeNapraviVrsticeGsi()
@@ -77,12 +77,12 @@ Public Class JobiTest
         File.WriteAllText(seznam, "P1   100.000   200.000   300.000" & vbCrLf & "P2; 100,5; 200,5; 300" & vbCrLf)
         Dim besedilo As String = ""
         Dim stanje As String = ""
-        Ui.Run(Sub()
-                   Ui.Datoteka(seznam)
-                   Okna.Form1.tsbUvoziTocke.PerformClick()
-                   besedilo = Okna.Form1.RichTextBox1.Text
-                   stanje = Okna.Form1.ToolStripStatusLabel1.Text & " " & Okna.Form1.tsbSaveAs.Text
-               End Sub)
+        Ui.Run(Sub() Ui.Slovensko(Sub()
+                                      Ui.Datoteka(seznam)
+                                      Okna.Form1.tsbUvoziTocke.PerformClick()
+                                      besedilo = Okna.Form1.RichTextBox1.Text
+                                      stanje = Okna.Form1.ToolStripStatusLabel1.Text & " " & Okna.Form1.tsbSaveAs.Text
+                                  End Sub))
         Assert.Equal("*110001+00000000000000P1 81..00+0000000000100000 82..00+0000000000200000 83..00+0000000000300000 " & vbCrLf &
                      "*110002+00000000000000P2 81..00+0000000000100500 82..00+0000000000200500 83..00+0000000000300000 " & vbCrLf, besedilo)
         Assert.Equal("Prebrano: 2/2 vrstic Shrani GSI", stanje)

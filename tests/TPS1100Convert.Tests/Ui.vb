@@ -121,6 +121,20 @@ Friend Module Ui
                End Function
     End Function
 
+    ''' <summary>
+    ''' Runs the work under Slovene culture, whose decimal sign is a comma and whose group sign is a
+    ''' point, as on the surveyors' machines the program is made for.
+    ''' </summary>
+    Public Sub Slovensko(delo As Action)
+        Dim kultura As Globalization.CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("sl-SI")
+        Try
+            delo()
+        Finally
+            Thread.CurrentThread.CurrentCulture = kultura
+        End Try
+    End Sub
+
     ''' <summary>A new empty folder in the temporary folder.</summary>
     Public Function NovaMapa() As String
         Dim mapa As String = Path.Combine(Path.GetTempPath(), "tps1100_" & Guid.NewGuid.ToString("N"))

@@ -1,8 +1,9 @@
 ''' <summary>The editor (Uredi) and the two calculators.</summary>
 Public Class UrejanjeTest
     ''' <summary>
-    ''' Inserts a code line of each kind, keeps the edits when a calculator opened
-    ''' from its own menu closes, saves, saves a copy and reloads the main window on closing.
+    ''' Inserts a code line of each kind under Slovene culture, keeps the edits when a calculator
+    ''' opened from its own menu closes, saves, saves a copy and reloads the main window on closing.
+    ''' Text that is no number goes in as 0.
     ''' </summary>
     <Fact>
     Public Sub UrediVstaviShraniInZapre()
@@ -10,7 +11,7 @@ Public Class UrejanjeTest
         Dim kopija As String = Path.Combine(Ui.NovaMapa(), "KOPIJA.GSI")
         Dim besedilo As String = ""
         Dim glavno As String = ""
-        Ui.Run(Sub()
+        Ui.Run(Sub() Ui.Slovensko(Sub()
                    Ui.Odgovori(Function(f) TypeOf f Is Form2,
                                Sub(f)
                                    Dim urejevalnik As Form2 = CType(f, Form2)
@@ -22,8 +23,10 @@ Public Class UrejanjeTest
                                    urejevalnik.ToolStripTextBox2.Text = "1,555"
                                    urejevalnik.ToolStripButton2.PerformClick()
                                    urejevalnik.ComBoxKoda.SelectedIndex = 10
-                                   urejevalnik.ToolStripTextBox3.Text = "20"
+                                   urejevalnik.ToolStripTextBox3.Text = "20,4"
                                    urejevalnik.ToolStripTextBox4.Text = "1013"
+                                   urejevalnik.ToolStripButton2.PerformClick()
+                                   urejevalnik.ToolStripTextBox4.Text = "x"
                                    urejevalnik.ToolStripButton2.PerformClick()
                                    urejevalnik.ComBoxKoda.SelectedIndex = 11
                                    urejevalnik.ToolStripTextBox5.Text = "45.3000"
@@ -41,10 +44,11 @@ Public Class UrejanjeTest
                                End Sub)
                    Okna.Form1.ButtonUrediDat.PerformClick()
                    glavno = Okna.Form1.RichTextBox1.Text
-               End Sub)
+               End Sub))
         Assert.StartsWith("*410000+0000000000000090 " & vbCrLf &
                           "*410000+0000000000000001 71....+0000000000000ST9 72....+0000000000001555 " & vbCrLf &
                           "*410000+0000000000000002 71....+0000000000000020 72....+0000000000001013 " & vbCrLf &
+                          "*410000+0000000000000002 71....+0000000000000020 72....+0000000000000000 " & vbCrLf &
                           "*410000+0000000000000003 71....+0000000000000ST9 72....+0000000004530000 " & vbCrLf & "*410001", besedilo)
         ' Mono's RichTextBox saves plain text with LF line ends.
         Assert.Equal(besedilo.Replace(vbCr, ""), File.ReadAllText(job))
@@ -53,8 +57,8 @@ Public Class UrejanjeTest
     End Sub
 
     ''' <summary>
-    ''' Izračunaj fills the results and the GSI line, Vstavi puts it into the editor, and Zapisnik
-    ''' reads it back.
+    ''' Izračunaj fills the results, draws the line north up and fills the GSI line, Vstavi puts it
+    ''' into the editor, and Zapisnik reads it back.
     ''' </summary>
     <Fact>
     Public Sub IzracunMeritveVstaviVrsticoVUrejevalnik()
@@ -63,6 +67,8 @@ Public Class UrejanjeTest
         Dim zapisnik As String = ""
         Dim stolpci As Integer() = {}
         Dim sestdeset As String = ""
+        Dim konstanta As String = ""
+        Dim risba As String = ""
         Ui.Run(Sub()
                    Ui.Odgovori(Function(f) TypeOf f Is Form2,
                                Sub(f)
@@ -74,6 +80,14 @@ Public Class UrejanjeTest
                                    izracun.cbPrizma.SelectedItem = "Leica Circ. Prism"
                                    izracun.Button1.PerformClick()
                                    rezultati = String.Join(" ", izracun.LabelIzrHz.Text, izracun.LabelIzrDh.Text, izracun.LabelIzrDhVis.Text, izracun.LabelIzrDs.Text, izracun.LabelIzrV.Text)
+                                   ' The line to a point north-east of the station runs up and right from the centre
+                                   ' (130, 130): read off the screen, as the form does not keep what it draws.
+                                   Using slika As New Drawing.Bitmap(1, 1), zaslon As Drawing.Graphics = Drawing.Graphics.FromImage(slika)
+                                       For Each y As Integer In {70, 190}
+                                           zaslon.CopyFromScreen(izracun.PointToScreen(New Drawing.Point(175, y)), Drawing.Point.Empty, slika.Size)
+                                           risba &= (slika.GetPixel(0, 0).ToArgb = Drawing.Color.DarkBlue.ToArgb) & " "
+                                       Next
+                                   End Using
                                    urejevalnik.RichTextBoxEdit.SelectionStart = 0
                                    izracun.Button2.PerformClick()
                                    stolpci = {izracun.LabelIzrHz, izracun.LabelIzrV, izracun.LabelIzrDs, izracun.LabelIzrDh, izracun.LabelIzrDhVis}.Select(Function(l) izracun.TableLayoutPanel2.GetColumn(l)).ToArray
@@ -81,6 +95,13 @@ Public Class UrejanjeTest
                                    izracun.tbStnE.Text = "0" : izracun.tbStnN.Text = "0" : izracun.tbMerE.Text = "259.8" : izracun.tbMerN.Text = "149.996"
                                    izracun.Button1.PerformClick()
                                    sestdeset = izracun.LabelIzrHz.Text & " " & izracun.tbGsiOut.Text.Split(" "c)(1)
+                                   ' A point straight above the station, and the Red Laser constant under Slovene culture.
+                                   Ui.Slovensko(Sub()
+                                                    izracun.tbMerE.Text = "0" : izracun.tbMerN.Text = "0"
+                                                    izracun.cbPrizma.SelectedItem = "Red Laser"
+                                                    izracun.Button1.PerformClick()
+                                                End Sub)
+                                   konstanta = izracun.tbGsiOut.Text.Split(" "c)(6)
                                    izracun.Close()
                                    urejevalnik.BtnShraniF2.PerformClick()
                                    urejevalnik.ToolStripButton3.PerformClick()
@@ -93,10 +114,15 @@ Public Class UrejanjeTest
         ' Each result stands under its header: Hz, V, D (poš.), D (hor.), dH.
         Assert.Equal({0, 1, 2, 3, 4}, stolpci)
         Assert.Equal("60.0000 21.324+0000000006000000", sestdeset)
+        Assert.Equal("58..16+0000000000000344", konstanta)
+        Assert.Equal("True False ", risba)
         Assert.Contains("P7 36.5212 88.5441 50.009 50.000 1.500 0.0000 0.950 130.000 140.000 301.000" & vbCrLf, zapisnik)
     End Sub
 
-    ''' <summary>Hz and its correction in D.MMSS summed, a GSI word read back, and both copied.</summary>
+    ''' <summary>
+    ''' Hz and its correction in D.MMSS summed, a GSI word read back, and both copied; text with a
+    ''' comma for the point, or with minutes only, is read too.
+    ''' </summary>
     <Fact>
     Public Sub PopravekOrientacijeSestejeKota()
         Dim izpis As String = ""
@@ -119,8 +145,14 @@ Public Class UrejanjeTest
                    hzCor.TextBox2.Text = "0.0000"
                    hzCor.ButtonIzr.PerformClick()
                    izpis &= " " & hzCor.MaskedTextBoxHzNovDms.Text
+                   Ui.Slovensko(Sub()
+                                    hzCor.TextBox1.Text = "30,1530"
+                                    hzCor.TextBox2.Text = "0.15"
+                                    hzCor.ButtonIzr.PerformClick()
+                                End Sub)
+                   izpis &= " " & hzCor.MaskedTextBoxHzNovDms.Text
                    hzCor.Close()
                End Sub)
-        Assert.Equal("350.258333 11.091667 11.0530 21.324+0000000001105300  30.1530 10.2000", izpis)
+        Assert.Equal("350.258333 11.091667 11.0530 21.324+0000000001105300  30.1530 10.2000 30.3030", izpis)
     End Sub
 End Class
