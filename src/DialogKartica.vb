@@ -27,9 +27,9 @@ Public Class DialogKartica
             My.Computer.FileSystem.CopyFile(inFolder, ColectDestFolder, True)
             Form1.datJob = ColectDestFolder
         Next
-        ' MultiSelect is off, so at most one file is copied; with nothing selected, datJob keeps
-        ' its previous value.
-        Form1.NaloziGsiJob()
+        ' MultiSelect is off, so at most one file is copied; with nothing selected nothing is
+        ' copied and no job is loaded.
+        If selectedItemsCollection.Count > 0 Then Form1.NaloziGsiJob()
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
 

@@ -137,12 +137,12 @@ Partial Class Form1
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.DefaultExt = "*.GSI"
+        Me.OpenFileDialog1.DefaultExt = "GSI"
         Me.OpenFileDialog1.Filter = "GSI Files|*.GSI"
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.DefaultExt = "*.txt"
+        Me.SaveFileDialog1.DefaultExt = "txt"
         Me.SaveFileDialog1.Title = "Save As..."
         '
         'ToolStripSeparator1

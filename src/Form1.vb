@@ -76,9 +76,10 @@ Public Class Form1
             Dim reader As IO.StreamReader
             reader = New IO.StreamReader("tps1100_kode.txt")
             Do While Not reader.EndOfStream
-                ' Each line must be "Name = Value". A line without "=" throws on nast(1), and text
-                ' after a second "=" is ignored.
+                ' Each line is "Name = Value"; a line without "=" (a blank one too) is skipped, and
+                ' text after a second "=" is ignored.
                 Dim nast() As String = reader.ReadLine.Split("=")
+                If nast.Length < 2 Then Continue Do
                 ' All spaces are removed, including those inside values.
                 Dim nastName As String = Replace(nast(0), " ", "")
                 Dim nastValue As String = Replace(nast(1), " ", "")
@@ -280,8 +281,10 @@ Public Class Form1
             Do While Not reader.EndOfStream
                 streamLines += 1
                 ' Space, semicolon and tab separate fields, and a comma is read as the decimal
-                ' point. A run of separators counts as one.
+                ' point. A run of separators counts as one, and a line with fewer than four fields
+                ' (a blank one too) is skipped.
                 Dim tock() As String = reader.ReadLine.Replace(" ", vbTab).Replace(";", vbTab).Replace(",", ".").Split(vbTab.ToCharArray, StringSplitOptions.RemoveEmptyEntries)
+                If tock.Length < 4 Then Continue Do
                 ' The id is padded to 16 characters: block 2 with id P12 gives
                 ' "*110002+0000000000000P12 ". The block number is the line's number in the point
                 ' list.
@@ -1023,9 +1026,10 @@ Public Class Form1
         reader.Dispose()
         reader.Close()
         My.Computer.FileSystem.DeleteFile("version.txt")
-        Dim aktV As Integer = aktVerzija.Replace(".", "")
-        Dim newV As Integer = newVerzija.Replace(".", "")
-        Dim vDif As Integer = newV - aktV
+        ' Versions are compared part by part, so 1.10 is newer than 1.9.
+        Dim aktV As Version = New Version(aktVerzija)
+        Dim newV As Version = New Version(newVerzija)
+        Dim vDif As Integer = newV.CompareTo(aktV)
         ' A difference of zero or less shows the current version only.
         If vDif <= 0 Then
             Dim msgText = "Trenutna verzija: " & aktVerzija & vbCrLf & vbCrLf & "Ni posodobitev..."

@@ -66,7 +66,7 @@ Public Class Form2
         ' PlainText writes the text without RTF markup, so the output stays a line-based text
         ' file.
         RichTextBoxEdit.SaveFile(My.Settings.ZadnjaMapa & "\" & My.Settings.Datoteka, RichTextBoxStreamType.PlainText)
-        ToolStripStatusLabel1.Text = "Shranjeno: " & SaveFileDialog2.FileName.ToString
+        ToolStripStatusLabel1.Text = "Shranjeno: " & My.Settings.ZadnjaMapa & "\" & My.Settings.Datoteka
         BtnShraniF2.Enabled = False
         DatotekaSpemembe = False
     End Sub

@@ -129,6 +129,11 @@ Public Class FormIzracunMeasure
         Form2.RichTextBoxEdit.SelectedText = tbGsiOut.Text & vbCrLf
     End Sub
 
+    Private Sub FormIzracunMeasure_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' The Graphics from CreateGraphics in Load is released with the form.
+        g.Dispose()
+    End Sub
+
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Me.Close()
     End Sub

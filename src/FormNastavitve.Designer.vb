@@ -225,12 +225,12 @@ Partial Class FormNastavitve
         'OpenFileDialogNast
         '
         Me.OpenFileDialogNast.CheckFileExists = False
-        Me.OpenFileDialogNast.DefaultExt = "Text File|*.txt"
+        Me.OpenFileDialogNast.DefaultExt = "txt"
         Me.OpenFileDialogNast.Filter = "Text File|*.txt|Any File|*.*"
         '
         'SaveFileDialogLog
         '
-        Me.SaveFileDialogLog.DefaultExt = "Text File|*.txt"
+        Me.SaveFileDialogLog.DefaultExt = "txt"
         Me.SaveFileDialogLog.FileName = "tps1100_log.txt"
         Me.SaveFileDialogLog.Filter = "Text File|*.txt"
         '
@@ -652,7 +652,7 @@ Partial Class FormNastavitve
         '
         'SaveFileDialogNast
         '
-        Me.SaveFileDialogNast.DefaultExt = "Text File|*.txt"
+        Me.SaveFileDialogNast.DefaultExt = "txt"
         Me.SaveFileDialogNast.FileName = "tps1100_kode.txt"
         Me.SaveFileDialogNast.Filter = "Text File|*.txt|Any File|*.*"
         '
