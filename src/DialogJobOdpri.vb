@@ -47,7 +47,7 @@ Public Class DialogJobOdpri
         LabelDatoteka.Text = datime.ToString
         LabelDatum.Text = datdatum.ToString
     End Sub
-    Private Sub ListView1_Selected_DoubleClick(sender As Object, e As EventArgs) Handles ListView1.DoubleClick
+    Private Sub ListView1_DoubleClick(sender As Object, e As EventArgs) Handles ListView1.DoubleClick
         NaloziJob()
         Me.Close()
     End Sub

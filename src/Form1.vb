@@ -980,7 +980,7 @@ Public Class Form1
         FormNastavitve.ShowDialog()
     End Sub
 
-    Private Sub OdpriGSIToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem4.Click
         UvoziGsiJob()
     End Sub
 
@@ -991,7 +991,7 @@ Public Class Form1
         ToolStripButton3.Enabled = False
     End Sub
 
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ButtonUrediDat.Click
+    Private Sub ButtonUrediDat_Click(sender As Object, e As EventArgs) Handles ButtonUrediDat.Click
         Form2.ShowDialog()
     End Sub
 

@@ -56,7 +56,7 @@ Public Class Form2
     ''' <summary>
     ''' Also fires for programmatic changes, including every line appended while loading.
     ''' </summary>
-    Private Sub RichTextBox1_TextChanged(sender As Object, e As EventArgs) Handles RichTextBoxEdit.TextChanged
+    Private Sub RichTextBoxEdit_TextChanged(sender As Object, e As EventArgs) Handles RichTextBoxEdit.TextChanged
         ToolStripStatusLabel1.Text = "Spremenjeni podatki... datoteka je bila urejana."
         BtnShraniF2.Enabled = True
         DatotekaSpemembe = True
@@ -166,11 +166,10 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Despite the name, this handles SelectedIndexChanged. Index 9 shows name and height, 10
-    ''' temperature and pressure, 11 name and Hz. Other codes hide every field, and index 0 also
-    ''' disables insert.
+    ''' Index 9 shows name and height, 10 temperature and pressure, 11 name and Hz. Other codes hide
+    ''' every field, and index 0 also disables insert.
     ''' </summary>
-    Private Sub ComBoxKoda_Click(sender As Object, e As EventArgs) Handles ComBoxKoda.SelectedIndexChanged
+    Private Sub ComBoxKoda_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComBoxKoda.SelectedIndexChanged
         If ComBoxKoda.SelectedIndex > 0 Then
             If ComBoxKoda.SelectedIndex = 9 Then
                 ToolStripButton2.Enabled = True

@@ -21,7 +21,7 @@ Public Class FormIzracunMeasure
         cbPrizma.SelectedIndex = 0
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbPrizma.SelectedIndexChanged
+    Private Sub cbPrizma_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbPrizma.SelectedIndexChanged
         ' The cases must match the cbPrizma item texts exactly, or no constant is set.
         Select Case cbPrizma.Text
             Case "Red Laser"
