@@ -32,7 +32,7 @@ Partial Class Form1
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
-        Me.ToolStripButtonpROJ = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButtonProjekti = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator()
         Me.tsbKartica = New System.Windows.Forms.ToolStripButton()
@@ -49,9 +49,9 @@ Partial Class Form1
         Me.OpenFileDialogTocke = New System.Windows.Forms.OpenFileDialog()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.MenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OdpriGSIToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NastavitveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
-        Me.PripraviGSIToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NavodilaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
         Me.PosodobitevToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoOAplikacijiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -154,7 +154,7 @@ Partial Class Form1
         '
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.ToolStrip1.ImageScalingSize = New System.Drawing.Size(24, 24)
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButtonpROJ, Me.ToolStripButton2, Me.ToolStripSeparator8, Me.tsbKartica, Me.tsbOpenFile, Me.ToolStripButtonPripravi, Me.ToolStripSeparator11, Me.ButtonUrediDat, Me.ToolStripSeparator1, Me.tsbConvert, Me.ToolStripButtonGeo, Me.tsbPointsOnly, Me.ToolStripButton3, Me.ToolStripSeparator4, Me.ToolStripLabel1})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButtonProjekti, Me.ToolStripButton2, Me.ToolStripSeparator8, Me.tsbKartica, Me.tsbOpenFile, Me.ToolStripButtonPripravi, Me.ToolStripSeparator11, Me.ButtonUrediDat, Me.ToolStripSeparator1, Me.tsbConvert, Me.ToolStripButtonGeo, Me.tsbPointsOnly, Me.ToolStripButton3, Me.ToolStripSeparator4, Me.ToolStripLabel1})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 28)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Padding = New System.Windows.Forms.Padding(10, 0, 10, 0)
@@ -162,15 +162,15 @@ Partial Class Form1
         Me.ToolStrip1.TabIndex = 0
         Me.ToolStrip1.Text = "ToolStrip1"
         '
-        'ToolStripButtonpROJ
+        'ToolStripButtonProjekti
         '
-        Me.ToolStripButtonpROJ.Image = Global.TPS1100_Convert.My.Resources.Resources.icons8_tree_structure_50
-        Me.ToolStripButtonpROJ.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButtonpROJ.Name = "ToolStripButtonpROJ"
-        Me.ToolStripButtonpROJ.Size = New System.Drawing.Size(51, 49)
-        Me.ToolStripButtonpROJ.Text = "Projekti"
-        Me.ToolStripButtonpROJ.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.ToolStripButtonpROJ.ToolTipText = "Urejenje projektov"
+        Me.ToolStripButtonProjekti.Image = Global.TPS1100_Convert.My.Resources.Resources.icons8_tree_structure_50
+        Me.ToolStripButtonProjekti.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButtonProjekti.Name = "ToolStripButtonProjekti"
+        Me.ToolStripButtonProjekti.Size = New System.Drawing.Size(51, 49)
+        Me.ToolStripButtonProjekti.Text = "Projekti"
+        Me.ToolStripButtonProjekti.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.ToolStripButtonProjekti.ToolTipText = "Urejenje projektov"
         '
         'ToolStripButton2
         '
@@ -306,32 +306,32 @@ Partial Class Form1
         '
         'MenuToolStripMenuItem
         '
-        Me.MenuToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OdpriGSIToolStripMenuItem, Me.ToolStripSeparator6, Me.PripraviGSIToolStripMenuItem, Me.ToolStripSeparator7, Me.PosodobitevToolStripMenuItem, Me.InfoOAplikacijiToolStripMenuItem, Me.ToolStripSeparator12, Me.IzhodToolStripMenuItem})
+        Me.MenuToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NastavitveToolStripMenuItem, Me.ToolStripSeparator6, Me.NavodilaToolStripMenuItem, Me.ToolStripSeparator7, Me.PosodobitevToolStripMenuItem, Me.InfoOAplikacijiToolStripMenuItem, Me.ToolStripSeparator12, Me.IzhodToolStripMenuItem})
         Me.MenuToolStripMenuItem.Image = Global.TPS1100_Convert.My.Resources.Resources.icons8_menu_50
         Me.MenuToolStripMenuItem.Name = "MenuToolStripMenuItem"
         Me.MenuToolStripMenuItem.Size = New System.Drawing.Size(85, 24)
         Me.MenuToolStripMenuItem.Text = "Program"
         '
-        'OdpriGSIToolStripMenuItem
+        'NastavitveToolStripMenuItem
         '
-        Me.OdpriGSIToolStripMenuItem.Image = Global.TPS1100_Convert.My.Resources.Resources.icons8_tools_50
-        Me.OdpriGSIToolStripMenuItem.Name = "OdpriGSIToolStripMenuItem"
-        Me.OdpriGSIToolStripMenuItem.Size = New System.Drawing.Size(153, 26)
-        Me.OdpriGSIToolStripMenuItem.Text = "Nastavitve"
-        Me.OdpriGSIToolStripMenuItem.ToolTipText = "Odpri Nastavitve aplikacije..."
+        Me.NastavitveToolStripMenuItem.Image = Global.TPS1100_Convert.My.Resources.Resources.icons8_tools_50
+        Me.NastavitveToolStripMenuItem.Name = "NastavitveToolStripMenuItem"
+        Me.NastavitveToolStripMenuItem.Size = New System.Drawing.Size(153, 26)
+        Me.NastavitveToolStripMenuItem.Text = "Nastavitve"
+        Me.NastavitveToolStripMenuItem.ToolTipText = "Odpri Nastavitve aplikacije..."
         '
         'ToolStripSeparator6
         '
         Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
         Me.ToolStripSeparator6.Size = New System.Drawing.Size(150, 6)
         '
-        'PripraviGSIToolStripMenuItem
+        'NavodilaToolStripMenuItem
         '
-        Me.PripraviGSIToolStripMenuItem.Image = Global.TPS1100_Convert.My.Resources.Resources.icons8_question_mark_48
-        Me.PripraviGSIToolStripMenuItem.Name = "PripraviGSIToolStripMenuItem"
-        Me.PripraviGSIToolStripMenuItem.Size = New System.Drawing.Size(153, 26)
-        Me.PripraviGSIToolStripMenuItem.Text = "Navodila"
-        Me.PripraviGSIToolStripMenuItem.ToolTipText = "Odpri navodila za uporabo aplikacije..."
+        Me.NavodilaToolStripMenuItem.Image = Global.TPS1100_Convert.My.Resources.Resources.icons8_question_mark_48
+        Me.NavodilaToolStripMenuItem.Name = "NavodilaToolStripMenuItem"
+        Me.NavodilaToolStripMenuItem.Size = New System.Drawing.Size(153, 26)
+        Me.NavodilaToolStripMenuItem.Text = "Navodila"
+        Me.NavodilaToolStripMenuItem.ToolTipText = "Odpri navodila za uporabo aplikacije..."
         '
         'ToolStripSeparator7
         '
@@ -614,8 +614,8 @@ Partial Class Form1
     Friend WithEvents ToolStripButtonGeo As ToolStripButton
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents MenuToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents OdpriGSIToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents PripraviGSIToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NastavitveToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NavodilaToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator6 As ToolStripSeparator
     Friend WithEvents InfoOAplikacijiToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents PosodobitevToolStripMenuItem As ToolStripMenuItem
@@ -639,7 +639,7 @@ Partial Class Form1
     Friend WithEvents ShraniToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStrip2 As ToolStrip
     Friend WithEvents ToolStripLabel2 As ToolStripLabel
-    Friend WithEvents ToolStripButtonpROJ As ToolStripButton
+    Friend WithEvents ToolStripButtonProjekti As ToolStripButton
     Friend WithEvents tsbFileName As ToolStripTextBox
     Friend WithEvents LabelDatoteka As ToolStripLabel
     Friend WithEvents tsbZacetek As ToolStripButton

@@ -972,11 +972,11 @@ Public Class Form1
         SplashScreen1.ShowDialog()
     End Sub
 
-    Private Sub PripraviGSIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PripraviGSIToolStripMenuItem.Click
+    Private Sub NavodilaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NavodilaToolStripMenuItem.Click
         Process.Start(My.Application.Info.DirectoryPath.ToString & "\Doc\Home.html")
     End Sub
 
-    Private Sub OdpriGSIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OdpriGSIToolStripMenuItem.Click
+    Private Sub NastavitveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NastavitveToolStripMenuItem.Click
         FormNastavitve.ShowDialog()
     End Sub
 
@@ -1045,7 +1045,7 @@ Public Class Form1
             End If
         End If
     End Sub
-    Private Sub ManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ManagerToolStripMenuItem.Click, ToolStripButtonpROJ.Click
+    Private Sub ManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ManagerToolStripMenuItem.Click, ToolStripButtonProjekti.Click
         FormGsiJobs.Show()
 
     End Sub

@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class Form2
 
-    Public DatotekaSpemembe As Boolean = False
+    Public DatotekaSpremembe As Boolean = False
 
     ''' <summary>
     ''' Reads the current job from disk each time the editor opens; edits stay while it is open.
@@ -22,7 +22,7 @@ Public Class Form2
         ToolStripStatusLabel1.Text = "Prebrano: " & streamline.ToString & " | Datoteka: " & My.Settings.ZadnjaMapa & "\" & My.Settings.Datoteka
         ' Each AppendText above fires TextChanged, which marks the file as changed. These resets
         ' must stay after the loop, or a freshly loaded file would look edited.
-        DatotekaSpemembe = False
+        DatotekaSpremembe = False
         BtnShraniF2.Enabled = False
         ' Index 0 is the blank item. Setting it fires SelectedIndexChanged, which hides the value
         ' fields and disables the insert button.
@@ -59,7 +59,7 @@ Public Class Form2
     Private Sub RichTextBoxEdit_TextChanged(sender As Object, e As EventArgs) Handles RichTextBoxEdit.TextChanged
         ToolStripStatusLabel1.Text = "Spremenjeni podatki... datoteka je bila urejana."
         BtnShraniF2.Enabled = True
-        DatotekaSpemembe = True
+        DatotekaSpremembe = True
     End Sub
 
     Private Sub BtnShraniF2_Click(sender As Object, e As EventArgs) Handles BtnShraniF2.Click, ShraniToolStripMenuItem.Click
@@ -68,7 +68,7 @@ Public Class Form2
         RichTextBoxEdit.SaveFile(My.Settings.ZadnjaMapa & "\" & My.Settings.Datoteka, RichTextBoxStreamType.PlainText)
         ToolStripStatusLabel1.Text = "Shranjeno: " & My.Settings.ZadnjaMapa & "\" & My.Settings.Datoteka
         BtnShraniF2.Enabled = False
-        DatotekaSpemembe = False
+        DatotekaSpremembe = False
     End Sub
 
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
@@ -81,42 +81,42 @@ Public Class Form2
                 ' Longer codes are not truncated.
                 SelectText = "*410000+" & My.Settings.KodaQuickSet.PadLeft(16, "0") & " "
                 BtnShraniF2.Enabled = True
-                DatotekaSpemembe = True
+                DatotekaSpremembe = True
 
             ElseIf ComBoxKoda.SelectedIndex = 2 Then
                 SelectText = "*410000+" & My.Settings.KodaSetAzi.PadLeft(16, "0") & " "
                 BtnShraniF2.Enabled = True
-                DatotekaSpemembe = True
+                DatotekaSpremembe = True
 
             ElseIf ComBoxKoda.SelectedIndex = 3 Then
                 SelectText = "*410000+" & My.Settings.KodaResection.PadLeft(16, "0") & " "
                 BtnShraniF2.Enabled = True
-                DatotekaSpemembe = True
+                DatotekaSpremembe = True
 
             ElseIf ComBoxKoda.SelectedIndex = 4 Then
                 SelectText = "*410000+" & My.Settings.KodaFreeStation.PadLeft(16, "0") & " "
                 BtnShraniF2.Enabled = True
-                DatotekaSpemembe = True
+                DatotekaSpremembe = True
 
             ElseIf ComBoxKoda.SelectedIndex = 5 Then
                 SelectText = "*410000+" & My.Settings.KodaOriHtTrans.PadLeft(16, "0") & " "
                 BtnShraniF2.Enabled = True
-                DatotekaSpemembe = True
+                DatotekaSpremembe = True
 
             ElseIf ComBoxKoda.SelectedIndex = 6 Then
                 SelectText = "*410000+" & My.Settings.KodaMeasOri.PadLeft(16, "0") & " "
                 BtnShraniF2.Enabled = True
-                DatotekaSpemembe = True
+                DatotekaSpremembe = True
 
             ElseIf ComBoxKoda.SelectedIndex = 7 Then
                 SelectText = "*410000+" & My.Settings.KodaMeas.PadLeft(16, "0") & " "
                 BtnShraniF2.Enabled = True
-                DatotekaSpemembe = True
+                DatotekaSpremembe = True
 
             ElseIf ComBoxKoda.SelectedIndex = 8 Then
                 SelectText = "*410000+" & My.Settings.KodaUserImport.PadLeft(16, "0") & " "
                 BtnShraniF2.Enabled = True
-                DatotekaSpemembe = True
+                DatotekaSpremembe = True
 
             ElseIf ComBoxKoda.SelectedIndex = 9 Then
                 Dim nameValueS As String = ToolStripTextBox1.Text.PadLeft(16, "0")
@@ -126,7 +126,7 @@ Public Class Form2
                 Dim heightValue As Double = Val(ToolStripTextBox2.Text.Replace(",", ".")) * 1000
                 SelectText = "*410000+" & My.Settings.KodaStojisce.PadLeft(16, "0") & " 71....+" & nameValueS.PadLeft(16, "0") & " 72....+" & Format(heightValue, "0000000000000000").ToString & " "
                 BtnShraniF2.Enabled = True
-                DatotekaSpemembe = True
+                DatotekaSpremembe = True
             ElseIf ComBoxKoda.SelectedIndex = 10 Then
                 ' Both values are rounded to whole numbers by Format. For example, 20.4 becomes
                 ' "0000000000000020".
@@ -134,7 +134,7 @@ Public Class Form2
                 Dim pressValueS As Double = Val(ToolStripTextBox4.Text.Replace(",", "."))
                 SelectText = "*410000+" & My.Settings.KodaStojisceInfo.PadLeft(16, "0") & " 71....+" & Format(tempValue, "0000000000000000").ToString & " 72....+" & Format(pressValueS, "0000000000000000").ToString & " "
                 BtnShraniF2.Enabled = True
-                DatotekaSpemembe = True
+                DatotekaSpremembe = True
             ElseIf ComBoxKoda.SelectedIndex = 11 Then
                 Dim nameValueS As String = ToolStripTextBox1.Text.PadLeft(16, "0")
                 ' The D.MMSS value is scaled by 100000. For example, "123.4530" becomes 12345300,
@@ -142,7 +142,7 @@ Public Class Form2
                 Dim hzValueS As Double = Val(ToolStripTextBox5.Text.Replace(",", ".")) * 100000
                 SelectText = "*410000+" & My.Settings.KodaStojisceOri.PadLeft(16, "0") & " 71....+" & nameValueS.PadLeft(16, "0") & " 72....+" & Format(hzValueS, "0000000000000000").ToString & " "
                 BtnShraniF2.Enabled = True
-                DatotekaSpemembe = True
+                DatotekaSpremembe = True
             End If
 
         End If

@@ -5,7 +5,7 @@ Public Class JobiTest
         Dim oznaka As String = ""
         Ui.Run(Sub() Okna.Form1.Show())
         Ui.Run(Sub()
-                   Okna.Form1.ToolStripButtonpROJ.PerformClick()
+                   Okna.Form1.ToolStripButtonProjekti.PerformClick()
                    Okna.FormGsiJobs.TextBoxNovProjekt.Text = "Test"
                    Okna.FormGsiJobs.ButtonNovProjekt.PerformClick()
                    Okna.FormGsiJobs.ButtonIzberi.PerformClick()

@@ -44,7 +44,7 @@ Public Class ProgramTest
                                    pisava &= "|" & nastavitve.LabelFontInfo.Text
                                    nastavitve.ButtonShraniZapri.PerformClick()
                                End Sub)
-                   Okna.Form1.OdpriGSIToolStripMenuItem.PerformClick()
+                   Okna.Form1.NastavitveToolStripMenuItem.PerformClick()
                    pisava &= "|" & Okna.Form1.RichTextBox1.Font.Name & " / " & Okna.Form1.RichTextBox1.Font.Size
                End Sub)
         Dim datoteka As String = File.ReadAllText("tps1100_kode.txt")
