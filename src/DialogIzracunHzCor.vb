@@ -28,14 +28,14 @@ Public Class DialogIzracunHzCor
         Dim DegHz As Double = DegHzInt + DegHzDms + DegHzSec
 
         ' izpis preračunanih Hz stopinj pomaknjenih decimalnih mest na desno (spremembe ukazov sem naredil v podforma) v masketextbox
-        MaskedTextBoxDegHz.Text = Format(DegHz, "0.000000").ToString
+        MaskedTextBoxDegHz.Text = Format(DegHz, "0.000000")
 
         'pridobivanje integer dela in vstavljanje v stevec
         Dim corrHz As String() = Split(TextBox2.Text.Replace(",", ".") & ".", ".")
         Dim DegHzCorInt As Double = Val(corrHz(0))
 
         '(decimalke v minute) minute deljene s stopinjami
-        Dim DegHzCorDms As Double = Val(Strings.Left(corrHz(1).ToString, 2)) / 60
+        Dim DegHzCorDms As Double = Val(Strings.Left(corrHz(1), 2)) / 60
 
         '(decimalke v sekunde) sekunde deljene s stopinjami
         Dim DegHzCorSec As Double = Val(Mid(corrHz(1), 3)) / 3600
@@ -45,7 +45,7 @@ Public Class DialogIzracunHzCor
         Dim DegHzCor As Double = DegHzCorInt + If(corrHz(0).Trim.StartsWith("-"), -1, 1) * (DegHzCorDms + DegHzCorSec)
 
         ' izpis preračunanih Hz stopinj pomaknjenih decimalnih mest na desno (spremembe ukazov sem naredil v podforma) v masketextbox
-        MaskedTextBoxDegHzCor.Text = Format(DegHzCor, "0.000000").ToString
+        MaskedTextBoxDegHzCor.Text = Format(DegHzCor, "0.000000")
 
         ' Prištevanje DegHz na novo CORR
         Dim DegHzNov As Double = DegHz + DegHzCor
@@ -61,11 +61,10 @@ Public Class DialogIzracunHzCor
         End If
 
         ' izpis preračunanih Hz oz. novih stopinj pomaknjenih decimalnih mest na desno (spremembe ukazov sem naredil v podforma) v masketextbox
-        MaskedTextBoxHzNov.Text = Format(DegHzNov, "0.000000").ToString
+        MaskedTextBoxHzNov.Text = Format(DegHzNov, "0.000000")
 
         'Izpis Hz v DMS izračun
         Dim test = MaskedTextBoxHzNov.Text
-        Dim test1 As String() = Split(test, ".")
 
         ' izpis preračunanih Hz v DMS v textbox
         Dim HzMerDmsInt As Double = Int(test)
@@ -76,10 +75,10 @@ Public Class DialogIzracunHzCor
         Dim HzMerDmsSec As Double = Format((HzMerDms - HzMerDmsMin) * 60, "00")
 
         ' združitev formata DMS brez presledkov, (premešanje pike)
-        Dim HzDms As String = HzMerDmsInt.ToString + "." + Format(HzMerDmsMin, "00").ToString + Format(HzMerDmsSec, "00").ToString
+        Dim HzDms As String = HzMerDmsInt.ToString + "." + Format(HzMerDmsMin, "00") + Format(HzMerDmsSec, "00")
         ' Sixteen digits as in the input masks: eight zeros, DDDMMSS and a trailing 0, the layout
         ' ButtonUpGsi_Click reads back.
-        Dim HzDmsGsi As String = "21.324" + "+00000000" + Format(HzMerDmsInt, "000").ToString + Format(HzMerDmsMin, "00").ToString + Format(HzMerDmsSec, "00").ToString + "0 "
+        Dim HzDmsGsi As String = "21.324" + "+00000000" + Format(HzMerDmsInt, "000") + Format(HzMerDmsMin, "00") + Format(HzMerDmsSec, "00") + "0 "
 
         'nastavitev mask za vnos v masktextBoxDMS
         MaskedTextBoxHzNovDms.Text = HzDms
@@ -101,10 +100,10 @@ Public Class DialogIzracunHzCor
         ' 100000 gives D.MMSS, e.g. 03015300 becomes 30.1530 (30° 15' 30"). Spaces are removed
         ' first so the mask's trailing space is not counted.
         Dim StartHz As Double = Strings.Right(Replace(MaskedTextBoxGsiHz.Text, " ", ""), 8) / 100000
-        TextBox1.Text = Format(StartHz, "0.0000").ToString
+        TextBox1.Text = Format(StartHz, "0.0000")
 
         Dim stopinjeCor As Double = Strings.Right(Replace(MaskedTextBoxGsiHzCor.Text, " ", ""), 8) / 100000
-        TextBox2.Text = Format(stopinjeCor, "0.0000").ToString
+        TextBox2.Text = Format(stopinjeCor, "0.0000")
 
     End Sub
 

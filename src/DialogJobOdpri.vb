@@ -5,10 +5,10 @@ Public Class DialogJobOdpri
     Dim datdatum As String
 
     Private Sub DialogJobOdpri_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        mapa = My.Settings.ProjektMapa.ToString
+        mapa = My.Settings.ProjektMapa
         ' The project folder is resolved under the application's own folder, not the working
         ' directory.
-        Dim ProjPath = My.Application.Info.DirectoryPath.ToString + "\" + mapa.ToString
+        Dim ProjPath = My.Application.Info.DirectoryPath + "\" + mapa
         Dim myFiles As System.Collections.ObjectModel.ReadOnlyCollection(Of String) =
             My.Computer.FileSystem.GetFiles(
                 ProjPath,
@@ -19,12 +19,12 @@ Public Class DialogJobOdpri
         For Each foundFile As String In myFiles
             ' Subitem 1 holds the full path; the selection handler reads it back to get the date
             ' and to open the job.
-            ListView1.Items.Add(System.IO.Path.GetFileName(foundFile).ToString).SubItems.Add(System.IO.Path.GetFullPath(foundFile))
+            ListView1.Items.Add(System.IO.Path.GetFileName(foundFile)).SubItems.Add(System.IO.Path.GetFullPath(foundFile))
             ' Index 0 is the only image in ImageListJob.
             ListView1.Items(i).ImageIndex = 0
             i += 1 ' increment counter
         Next
-        LabelMapa.Text = mapa.ToString
+        LabelMapa.Text = mapa
     End Sub
     Private Sub NaloziJob()
         ' datJob must be set before NaloziGsiJob runs.
@@ -44,8 +44,8 @@ Public Class DialogJobOdpri
         Else
             OK_Button.Enabled = True
         End If
-        LabelDatoteka.Text = datime.ToString
-        LabelDatum.Text = datdatum.ToString
+        LabelDatoteka.Text = datime
+        LabelDatum.Text = datdatum
     End Sub
     Private Sub ListView1_DoubleClick(sender As Object, e As EventArgs) Handles ListView1.DoubleClick
         NaloziJob()

@@ -4,7 +4,7 @@ Imports Microsoft.VisualBasic.FileIO
 Public Class DialogKartica
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        Dim projektMapa As String = My.Application.Info.DirectoryPath.ToString() + "\" + My.Settings.ProjektMapa.ToString() + "\"
+        Dim projektMapa As String = My.Application.Info.DirectoryPath + "\" + My.Settings.ProjektMapa + "\"
 
         ' Pregled označenih Fileov v ListView
         Dim selectedItemsCollection As ListView.SelectedListViewItemCollection = ListViewGsiJob.SelectedItems
@@ -15,17 +15,13 @@ Public Class DialogKartica
         For Each selectedItem As ListViewItem In selectedItemsCollection
             fileName = selectedItem.SubItems(0).Text
             filePath = selectedItem.SubItems(1).Text
-            ' Pridobitev datuma datoteke 
-            Dim DatFile As String = My.Computer.FileSystem.GetFileInfo(filePath).LastWriteTime
-            Dim inFolder As String = filePath
-            Dim outFolder As String = fileName
 
             ' For example, "C:\App\" + "Projekt" + "\" + "JOB1.GSI"; an existing file of that name
             ' is overwritten.
-            Dim ColectDestFolder As String = projektMapa + outFolder
+            Dim ciljnaDatoteka As String = projektMapa + fileName
             ' TEST za OK_Button Click
-            My.Computer.FileSystem.CopyFile(inFolder, ColectDestFolder, True)
-            Form1.datJob = ColectDestFolder
+            My.Computer.FileSystem.CopyFile(filePath, ciljnaDatoteka, True)
+            Form1.datJob = ciljnaDatoteka
         Next
         ' MultiSelect is off, so at most one file is copied; with nothing selected nothing is
         ' copied and no job is loaded.
@@ -70,7 +66,7 @@ Public Class DialogKartica
                 datumZapisa = My.Computer.FileSystem.GetFileInfo(tabestr).LastWriteTime
                 ' The item text is the file name and sub-item 1 holds the full path, which the
                 ' selection and import handlers read back.
-                ListViewGsiJob.Items.Add(Path.GetFileName(tabestr).ToString(), 1).SubItems.Add(System.IO.Path.GetFullPath(tabestr))
+                ListViewGsiJob.Items.Add(Path.GetFileName(tabestr), 1).SubItems.Add(System.IO.Path.GetFullPath(tabestr))
                 ' The list was cleared above, so i always equals the index of the item just added.
                 ListViewGsiJob.Items.Item(i).ToolTipText = datumZapisa.ToString
                 i = i + 1
@@ -83,19 +79,17 @@ Public Class DialogKartica
         ' Branje Datuma datoteke za prikaz
         ' Pregled označenih Fileov v ListView
         Dim selectedItemsCollection As ListView.SelectedListViewItemCollection = ListViewGsiJob.SelectedItems
-        Dim fileName As String = ""
         Dim filePath As String = ""
         Dim DatFile As String = ""
 
         ' selectedItem As ListViewItem
         For Each selectedItem As ListViewItem In selectedItemsCollection
-            fileName = selectedItem.SubItems(0).Text
             filePath = selectedItem.SubItems(1).Text
             DatFile = My.Computer.FileSystem.GetFileInfo(filePath).LastWriteTime
         Next
         ' This event also fires when the selection is cleared, leaving both values empty.
-        Label3.Text = "Datum zapisa: " + DatFile.ToString
-        Label4.Text = "Datoteka: " + filePath.ToString
+        Label3.Text = "Datum zapisa: " + DatFile
+        Label4.Text = "Datoteka: " + filePath
     End Sub
 
 End Class

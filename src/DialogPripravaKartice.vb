@@ -24,7 +24,7 @@ Public Class DialogPripravaKartice
     ''' </summary>
     Private Sub PripravaKartice()
 
-        Dim MyProgramPath As String = My.Application.Info.DirectoryPath.ToString 'Pot do programa
+        Dim MyProgramPath As String = My.Application.Info.DirectoryPath 'Pot do programa
         Dim MySelectedDrive As String = ComboBox1.Text 'Oznacen pogon na kateri naj se skopira virtualna kartica
 
 
@@ -130,7 +130,6 @@ Public Class DialogPripravaKartice
         Dim MySelectedCard As String = ComboBox1.Text
         ' Removes the trailing backslash so the message shows "E:".
         Dim MyDrive As String = ComboBox1.Text.Replace("\", "")
-        Dim MyFormat As String = LabelTip.Text
         Dim MyDriveName As String = TextBoxPogonIme.Text
 
         If MsgBox("Priprava pogona: " & MyDrive & " [" & MyDriveName & "]" & vbNewLine & vbNewLine &
@@ -167,8 +166,8 @@ Public Class DialogPripravaKartice
                 Dim MyOccupiedSpace As Object = MySize - MyFreeSpace 'Zasedenega prostora
 
                 LabelSize.Text = MySize.ToString & "/" & MyFreeSpace.ToString & " MB" 'LabelSize
-                TextBoxPogonIme.Text = Drive.VolumeLabel.ToString 'TextboxPogonIme
-                LabelTip.Text = Drive.DriveFormat.ToString 'LabelTip
+                TextBoxPogonIme.Text = Drive.VolumeLabel 'TextboxPogonIme
+                LabelTip.Text = Drive.DriveFormat 'LabelTip
 
                 ' Maximum must be set before Value. The ProgressBar throws if Value is above the
                 ' current Maximum.
@@ -220,8 +219,8 @@ Public Class DialogPripravaKartice
                 Dim MyOccupiedSpace As Object = MySize - MyFreeSpace 'Zasedenega prostora
 
                 LabelSize.Text = MySize.ToString & "/" & MyFreeSpace.ToString & " MB" 'LabelSize
-                TextBoxPogonIme.Text = Drive.VolumeLabel.ToString 'TextboxPogonIme
-                LabelTip.Text = Drive.DriveFormat.ToString 'LabelTip
+                TextBoxPogonIme.Text = Drive.VolumeLabel 'TextboxPogonIme
+                LabelTip.Text = Drive.DriveFormat 'LabelTip
 
                 ProgressBar1.Maximum = MySize '100%
                 ProgressBar1.Value = MyOccupiedSpace 'Zasedenega prostora

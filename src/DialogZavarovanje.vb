@@ -17,7 +17,7 @@ Public Class DialogZavarovanje
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         ' The combo box text is the card's root, for example "E:\".
-        Dim mapaZavarovanja As String = My.Application.Info.DirectoryPath.ToString & "\Zavarovanja\" & Format(Now, "yyyy-MM-dd_HH-mm-ss")
+        Dim mapaZavarovanja As String = My.Application.Info.DirectoryPath & "\Zavarovanja\" & Format(Now, "yyyy-MM-dd_HH-mm-ss")
         My.Computer.FileSystem.CopyDirectory(cbPgon.Text, mapaZavarovanja)
         MsgBox("Kartica zavarovana v:" & vbNewLine & mapaZavarovanja, MsgBoxStyle.Information, "Zavarovanje Kartice")
         Me.DialogResult = System.Windows.Forms.DialogResult.OK

@@ -35,7 +35,7 @@ Public Class Form1
 
         Me.Text = My.Application.Info.Title & " " & My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.Minor.ToString
 
-        RichTextBox1.AppendText(My.Settings.DatLogfile.ToString & vbCrLf & vbCrLf & "Verzija: " & My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.Minor.ToString & "." & My.Application.Info.Version.Build.ToString & "." & My.Application.Info.Version.Revision.ToString)
+        RichTextBox1.AppendText(My.Settings.DatLogfile & vbCrLf & vbCrLf & "Verzija: " & My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.Minor.ToString & "." & My.Application.Info.Version.Build.ToString & "." & My.Application.Info.Version.Revision.ToString)
 
         ' On first run the font is seeded from the designer font, so the next step always has a
         ' font name.
@@ -232,7 +232,7 @@ Public Class Form1
     ''' </summary>
     Public Sub UvoziGsiJob()
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Dim DirAll As String = My.Application.Info.DirectoryPath.ToString & "\" & My.Settings.ProjektMapa.ToString & "\"   'Mapa projekti
+            Dim DirAll As String = My.Application.Info.DirectoryPath & "\" & My.Settings.ProjektMapa & "\"   'Mapa projekti
             Dim fileFrom As String = OpenFileDialog1.FileName   'Datoteka od kod
             Dim fileTo As String = Path.GetFileName(OpenFileDialog1.FileName)   'Datoteka do
             Dim datoteka As String = DirAll & fileTo            'Datoteka kopija
@@ -254,7 +254,7 @@ Public Class Form1
             My.Settings.Datoteka = OpenFileDialog1.SafeFileName
             My.Settings.ZadnjaMapa = Path.GetDirectoryName(datoteka)
             tsbFileName.Text = My.Settings.Datoteka
-            ToolStripStatusLabel1.Text = fileFrom.ToString & " -> " & datoteka.ToString
+            ToolStripStatusLabel1.Text = fileFrom & " -> " & datoteka
             tsbSaveAs.Text = "Shrani ..."
             tsbSaveAs.Enabled = False
             ShraniToolStripMenuItem.Enabled = False
@@ -320,10 +320,10 @@ Public Class Form1
         SaveFileDialog1.InitialDirectory = My.Settings.MapaShrani
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             RichTextBox1.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
-            My.Computer.FileSystem.WriteAllText(DatotekaLogfile, DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss") & " | " & OpenFileDialog1.FileName.ToString & " -> " & SaveFileDialog1.FileName.ToString & vbCrLf, True)
+            My.Computer.FileSystem.WriteAllText(DatotekaLogfile, DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss") & " | " & OpenFileDialog1.FileName & " -> " & SaveFileDialog1.FileName & vbCrLf, True)
             My.Settings.MapaShrani = Path.GetDirectoryName(SaveFileDialog1.FileName)
             My.Settings.Save()
-            ToolStripStatusLabel1.Text = "Datoteka shranjena >>> " & SaveFileDialog1.FileName.ToString
+            ToolStripStatusLabel1.Text = "Datoteka shranjena >>> " & SaveFileDialog1.FileName
             ' The background colour marks the output as saved.
             RichTextBox1.BackColor = SystemColors.ControlLightLight
             ShraniToolStripMenuItem.Enabled = False
@@ -355,7 +355,6 @@ Public Class Form1
         ElseIf My.Settings.Stolpci = 1 Then
             stolpci = vbTab
         End If
-        Dim kodaF41 As String = ""
         Do While Not reader.EndOfStream
             Dim tmpp() As String = reader.ReadLine.Split(" ")
             ' Removing "*" lets the first word start with its code like every other word.
@@ -587,14 +586,13 @@ Public Class Form1
                         vrednostVr = stolpci & "Year.Sec= " & Format(tmpd, "0.00")
                     Else
                         ' Words with codes not listed above are dropped from the log.
-                        Dim tmpd As Double = 0
                         vrednostVr = ""
                     End If
                     ' Format uses the current culture's decimal separator; with "Pika" commas are
                     ' turned into dots, except in the point id.
                     If My.Settings.DecimalnoLocilo = "Pika" Then
                         If kodaVr <> "11" Then
-                            vrednostVr = vrednostVr.ToString.Replace(",", ".")
+                            vrednostVr = vrednostVr.Replace(",", ".")
                         End If
                     End If
                     RichTextBox1.AppendText(vrednostVr)
@@ -698,7 +696,7 @@ Public Class Form1
                         Dim tmpd As Double = vrednostVr / 1000
                         vrednostVr = Format(tmpd, "0.000")
                         If My.Settings.DecimalnoLocilo = "Pika" Then
-                            vrednostVr = vrednostVr.ToString.Replace(",", ".")
+                            vrednostVr = vrednostVr.Replace(",", ".")
                         End If
                         'koo min/max
                         If Double.IsNaN(kooEMax) Then
@@ -716,7 +714,7 @@ Public Class Form1
                         Dim tmpd As Double = vrednostVr / 1000
                         vrednostVr = Format(tmpd, "0.000")
                         If My.Settings.DecimalnoLocilo = "Pika" Then
-                            vrednostVr = vrednostVr.ToString.Replace(",", ".")
+                            vrednostVr = vrednostVr.Replace(",", ".")
                         End If
                         'N
                         'koo min/max
@@ -736,7 +734,7 @@ Public Class Form1
                         Dim tmpd As Double = vrednostVr / 1000
                         vrednostVr = Format(tmpd, "0.000")
                         If My.Settings.DecimalnoLocilo = "Pika" Then
-                            vrednostVr = vrednostVr.ToString.Replace(",", ".")
+                            vrednostVr = vrednostVr.Replace(",", ".")
                         End If
                         If iStation = 2 Then
                             RichTextBox1.AppendText(stolpci & vrednostVr & stolpci & "MEAS")
@@ -749,7 +747,7 @@ Public Class Form1
                         Dim tmpd As Double = vrednostVr / 1000
                         vrednostVr = Format(tmpd, "0.000")
                         If My.Settings.DecimalnoLocilo = "Pika" Then
-                            vrednostVr = vrednostVr.ToString.Replace(",", ".")
+                            vrednostVr = vrednostVr.Replace(",", ".")
                         End If
                         'koo min/max
                         If Double.IsNaN(kooEMax) Then
@@ -767,7 +765,7 @@ Public Class Form1
                         Dim tmpd As Double = vrednostVr / 1000
                         vrednostVr = Format(tmpd, "0.000")
                         If My.Settings.DecimalnoLocilo = "Pika" Then
-                            vrednostVr = vrednostVr.ToString.Replace(",", ".")
+                            vrednostVr = vrednostVr.Replace(",", ".")
                         End If
                         'N
                         'koo min/max
@@ -787,11 +785,10 @@ Public Class Form1
                         Dim tmpd As Double = vrednostVr / 1000
                         vrednostVr = Format(tmpd, "0.000")
                         If My.Settings.DecimalnoLocilo = "Pika" Then
-                            vrednostVr = vrednostVr.ToString.Replace(",", ".")
+                            vrednostVr = vrednostVr.Replace(",", ".")
                         End If
                         RichTextBox1.AppendText(stolpci & vrednostVr & stolpci & "STA")
                     Else
-                        Dim tmpd As Double = 0
                         vrednostVr = ""
                     End If
                 End If
@@ -852,20 +849,20 @@ Public Class Form1
                 If kodaF41v = My.Settings.KodaStojisce Then
                     Dim tmp1 As String = Strings.Right(tmpp(1), 16).TrimStart("0") 'Stojišče ID
                     Dim tmp2 As Double = Strings.Right(tmpp(2), 17).TrimStart("0") / 1000    'Višina instr.
-                    obvTock = tmp1 & " " & Format(tmp2, "0.000").ToString & vbCrLf
+                    obvTock = tmp1 & " " & Format(tmp2, "0.000") & vbCrLf
                     setup = 0
                 End If
                 If kodaF41v = My.Settings.KodaStojisceInfo Then
                     WrZacetni = Strings.Right(tmpp(1), 16).TrimStart("0") 'Initial Temperature (°C)
                     HrZacetna = Strings.Right(tmpp(2), 16).TrimStart("0") 'Initial Pressure (mbar)
                     ' Pressure times 0.750062 with two decimals, e.g. 1013 → 759.81.
-                    HrZacetna = Format(HrZacetna * 0.750062, "0.00").ToString
+                    HrZacetna = Format(HrZacetna * 0.750062, "0.00")
                     setup = 0
                 End If
                 If kodaF41v = My.Settings.KodaStojisceOri Then
                     Dim tmp1 As String = Strings.Right(tmpp(1), 16).TrimStart("0") 'Orientacija ID
                     Dim tmp2 As Double = Strings.Right(tmpp(2), 17).TrimStart("0") / 100000    'Kot Orientacije
-                    obvTock = tmp1.ToString & " " & Format(tmp2, "0.0000").ToString & vbCrLf
+                    obvTock = tmp1 & " " & Format(tmp2, "0.0000") & vbCrLf
                     setup = 0
                 End If
                 If kodaF41v = My.Settings.KodaUserImport Then
@@ -927,19 +924,19 @@ Public Class Form1
                     Dim tmp3 As Double = Strings.Right(tmpp(2), 17) / 100000   'Kot V
                     Dim tmp4 As Double = Strings.Right(tmpp(3), 17) / 1000   'SD
                     Dim tmp5 As Double = Strings.Right(tmpp(5), 17) / 1000   'Reflector hight
-                    obvTock = tmp1 & " " & Format(tmp2, "0.0000").ToString & " " & Format(tmp3, "0.0000").ToString & " " & Format(tmp4, "0.000").ToString & " " & Format(tmp5, "0.000").ToString() & vbCrLf
+                    obvTock = tmp1 & " " & Format(tmp2, "0.0000") & " " & Format(tmp3, "0.0000") & " " & Format(tmp4, "0.000") & " " & Format(tmp5, "0.000") & vbCrLf
                 End If
                 If kodaF41v = My.Settings.KodaMeasOri Then
                     Dim tmp1 As String = Strings.Right(tmpp(0), 16).TrimStart("0")
                     Dim tmp2 As Double = Strings.Right(tmpp(1), 17) / 100000   'Kot Hz-ORI
-                    obvTock = tmp1 & " " & Format(tmp2, "0.0000").ToString() & vbCrLf
+                    obvTock = tmp1 & " " & Format(tmp2, "0.0000") & vbCrLf
                 End If
                 If kodaF41v = My.Settings.KodaQuickSet Then
                     If Strings.Left(tmpp(1), 2) = "84" Then
                         Dim tmp1 As String = Strings.Right(tmpp(0), 16).TrimStart("0")
                         ' Read from the 5th word by position.
                         Dim tmp2 As Double = Strings.Right(tmpp(4), 17) / 1000   'Polmer-Orientacija
-                        obvTock = tmp1 & " " & Format(tmp2, "0.000").ToString() & vbCrLf
+                        obvTock = tmp1 & " " & Format(tmp2, "0.000") & vbCrLf
                     End If
                 End If
                 If kodaF41v = My.Settings.KodaFreeStation Then
@@ -947,7 +944,7 @@ Public Class Form1
                         Dim tmp1 As String = Strings.Right(tmpp(0), 16).TrimStart("0")
                         ' Read from the 7th word by position.
                         Dim tmp2 As Double = Strings.Right(tmpp(6), 17) / 1000   'Inst elevation
-                        obvTock = tmp1 & " " & Format(tmp2, "0.000").ToString() & vbCrLf
+                        obvTock = tmp1 & " " & Format(tmp2, "0.000") & vbCrLf
                     End If
                 End If
             End If
@@ -973,7 +970,7 @@ Public Class Form1
     End Sub
 
     Private Sub NavodilaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NavodilaToolStripMenuItem.Click
-        Process.Start(My.Application.Info.DirectoryPath.ToString & "\Doc\Home.html")
+        Process.Start(My.Application.Info.DirectoryPath & "\Doc\Home.html")
     End Sub
 
     Private Sub NastavitveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NastavitveToolStripMenuItem.Click
@@ -1035,9 +1032,9 @@ Public Class Form1
             Dim msgText = "Trenutna verzija: " & aktVerzija & vbCrLf & vbCrLf & "Ni posodobitev..."
             Dim caption = "Preverjanje posodobitev"
             Dim respond = MsgBoxStyle.OkOnly
-            Dim result = MsgBox(msgText, respond, caption)
+            MsgBox(msgText, respond, caption)
         Else
-            Dim msgText = "Trenutna verzija: " & aktVerzija.ToString & vbCrLf & "Nova verzija: " & newVerzija.ToString & vbCrLf & vbCrLf & "Odprem stran za prenos?"
+            Dim msgText = "Trenutna verzija: " & aktVerzija & vbCrLf & "Nova verzija: " & newVerzija & vbCrLf & vbCrLf & "Odprem stran za prenos?"
             Dim caption = "Preverjanje posodobitev"
             Dim respond = MsgBoxStyle.YesNo
             If MsgBox(msgText, respond, caption) = vbYes Then
@@ -1078,7 +1075,7 @@ Public Class Form1
     End Sub
 
     Private Sub tsbMapaZav_Click(sender As Object, e As EventArgs) Handles tsbMapaZav.Click
-        Process.Start(My.Application.Info.DirectoryPath.ToString & "\Zavarovanja")
+        Process.Start(My.Application.Info.DirectoryPath & "\Zavarovanja")
     End Sub
 
     Private Sub tsbPodMer_Click(sender As Object, e As EventArgs) Handles tsbPodMer.Click

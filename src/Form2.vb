@@ -124,7 +124,7 @@ Public Class Form2
                 ' example, "1,555" becomes 1555, written as "0000000000001555". Val reads the value
                 ' with the point whatever the culture, and text that is no number as 0.
                 Dim heightValue As Double = Val(ToolStripTextBox2.Text.Replace(",", ".")) * 1000
-                SelectText = "*410000+" & My.Settings.KodaStojisce.PadLeft(16, "0") & " 71....+" & nameValueS.PadLeft(16, "0") & " 72....+" & Format(heightValue, "0000000000000000").ToString & " "
+                SelectText = "*410000+" & My.Settings.KodaStojisce.PadLeft(16, "0") & " 71....+" & nameValueS.PadLeft(16, "0") & " 72....+" & Format(heightValue, "0000000000000000") & " "
                 BtnShraniF2.Enabled = True
                 DatotekaSpremembe = True
             ElseIf ComBoxKoda.SelectedIndex = 10 Then
@@ -132,7 +132,7 @@ Public Class Form2
                 ' "0000000000000020".
                 Dim tempValue As Double = Val(ToolStripTextBox3.Text.Replace(",", "."))
                 Dim pressValueS As Double = Val(ToolStripTextBox4.Text.Replace(",", "."))
-                SelectText = "*410000+" & My.Settings.KodaStojisceInfo.PadLeft(16, "0") & " 71....+" & Format(tempValue, "0000000000000000").ToString & " 72....+" & Format(pressValueS, "0000000000000000").ToString & " "
+                SelectText = "*410000+" & My.Settings.KodaStojisceInfo.PadLeft(16, "0") & " 71....+" & Format(tempValue, "0000000000000000") & " 72....+" & Format(pressValueS, "0000000000000000") & " "
                 BtnShraniF2.Enabled = True
                 DatotekaSpremembe = True
             ElseIf ComBoxKoda.SelectedIndex = 11 Then
@@ -140,7 +140,7 @@ Public Class Form2
                 ' The D.MMSS value is scaled by 100000. For example, "123.4530" becomes 12345300,
                 ' written as "0000000012345300".
                 Dim hzValueS As Double = Val(ToolStripTextBox5.Text.Replace(",", ".")) * 100000
-                SelectText = "*410000+" & My.Settings.KodaStojisceOri.PadLeft(16, "0") & " 71....+" & nameValueS.PadLeft(16, "0") & " 72....+" & Format(hzValueS, "0000000000000000").ToString & " "
+                SelectText = "*410000+" & My.Settings.KodaStojisceOri.PadLeft(16, "0") & " 71....+" & nameValueS.PadLeft(16, "0") & " 72....+" & Format(hzValueS, "0000000000000000") & " "
                 BtnShraniF2.Enabled = True
                 DatotekaSpremembe = True
             End If
@@ -249,7 +249,7 @@ Public Class Form2
     Private Sub ShraniKotToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShraniKotToolStripMenuItem.Click
         If SaveFileDialog2.ShowDialog = Windows.Forms.DialogResult.OK Then
             RichTextBoxEdit.SaveFile(SaveFileDialog2.FileName, RichTextBoxStreamType.PlainText)
-            ToolStripStatusLabel1.Text = "Shranjeno: " & SaveFileDialog2.FileName.ToString
+            ToolStripStatusLabel1.Text = "Shranjeno: " & SaveFileDialog2.FileName
         End If
     End Sub
 End Class

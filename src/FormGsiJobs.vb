@@ -5,7 +5,7 @@ Imports System.IO
 ''' project in its own folder under "Projekti"; both are beside the program.
 ''' </summary>
 Public Class FormGsiJobs
-    Dim mapaProjekti As String = My.Application.Info.DirectoryPath.ToString & "\Projekti"
+    Dim mapaProjekti As String = My.Application.Info.DirectoryPath & "\Projekti"
 
     Private Sub FormGsiJobs_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         NaloziProjekte(My.Settings.Projekt)

@@ -1,4 +1,3 @@
-Imports System.IO.Compression
 Public Class FormIzracunMeasure
     Public g As Graphics
     Dim stnE
@@ -74,12 +73,12 @@ Public Class FormIzracunMeasure
         stnN = CDbl(tbStnN.Text)
         stnH = CDbl(tbStnH.Text)
         stnHinst = CDbl(tbStnHins.Text)
-        merIme = tbMerIme.Text.ToString
+        merIme = tbMerIme.Text
         merE = CDbl(tbMerE.Text)
         merN = CDbl(tbMerN.Text)
         merH = CDbl(tbMerH.Text)
         merHpriz = CDbl(tbMerHpriz.Text)
-        merPriz = cbPrizma.Text.ToString
+        merPriz = cbPrizma.Text
         ' The constants set above are written with a point, so the constant is read as the
         ' editor reads its values: a comma counts as the point, whatever the culture.
         merPrCons = Val(tbMerPrCons.Text.Replace(",", "."))

@@ -17,18 +17,18 @@ Public Class FormNastavitve
             RadioButton4.Checked = True
         End If
 
-        TextBoxStoj.Text = My.Settings.KodaStojisce.ToString
-        TextBoxStojInfo.Text = My.Settings.KodaStojisceInfo.ToString
-        TextBoxOriHz.Text = My.Settings.KodaStojisceOri.ToString
-        TextBoxQuickSet.Text = My.Settings.KodaQuickSet.ToString
-        TextBoxSetAzi.Text = My.Settings.KodaSetAzi.ToString
-        TextBoxRes.Text = My.Settings.KodaResection.ToString
-        TextBoxFree.Text = My.Settings.KodaFreeStation.ToString
-        TextBoxOriHt.Text = My.Settings.KodaOriHtTrans.ToString
-        TextBoxMeasOri.Text = My.Settings.KodaMeasOri.ToString
-        TextBoxMeas.Text = My.Settings.KodaMeas.ToString
-        TextBoxImport.Text = My.Settings.KodaUserImport.ToString
-        TextBoxLog.Text = My.Settings.DatLogfile.ToString
+        TextBoxStoj.Text = My.Settings.KodaStojisce
+        TextBoxStojInfo.Text = My.Settings.KodaStojisceInfo
+        TextBoxOriHz.Text = My.Settings.KodaStojisceOri
+        TextBoxQuickSet.Text = My.Settings.KodaQuickSet
+        TextBoxSetAzi.Text = My.Settings.KodaSetAzi
+        TextBoxRes.Text = My.Settings.KodaResection
+        TextBoxFree.Text = My.Settings.KodaFreeStation
+        TextBoxOriHt.Text = My.Settings.KodaOriHtTrans
+        TextBoxMeasOri.Text = My.Settings.KodaMeasOri
+        TextBoxMeas.Text = My.Settings.KodaMeas
+        TextBoxImport.Text = My.Settings.KodaUserImport
+        TextBoxLog.Text = My.Settings.DatLogfile
 
         ' Shows name and size, for example "Arial / 10".
         LabelFontInfo.Text = My.Settings.Pisava + " / " + My.Settings.PisavaVelikost.ToString
@@ -103,9 +103,9 @@ Public Class FormNastavitve
 
     Private Sub ButtonOdpriLog_Click(sender As Object, e As EventArgs) Handles ButtonOdpriLog.Click
         If SaveFileDialogLog.ShowDialog() = DialogResult.OK Then
-            TextBoxLog.Text = SaveFileDialogLog.FileName.ToString
+            TextBoxLog.Text = SaveFileDialogLog.FileName
             ' Closing stores TextBoxLog again, so the text box is the value that ends up saved.
-            My.Settings.DatLogfile = SaveFileDialogLog.FileName.ToString
+            My.Settings.DatLogfile = SaveFileDialogLog.FileName
         End If
     End Sub
 
@@ -160,13 +160,10 @@ Public Class FormNastavitve
                 Dim tmp() As String = vrsta.Split("="c)
                 If tmp.Length < 2 Then Continue While
 
-                Dim str1 As String = tmp(0)
-                Dim str2 As String = tmp(1)
-
                 ' Removes every space, including spaces inside a value. Key matching is
                 ' case-sensitive.
-                Dim s1 As String = Replace(str1, " ", "")
-                Dim s2 As String = Replace(str2, " ", "")
+                Dim s1 As String = Replace(tmp(0), " ", "")
+                Dim s2 As String = Replace(tmp(1), " ", "")
 
                 ' DecimalnoLocilo and StolpciTab appear in exported files but are not read back.
                 ' Unknown keys are ignored. If a key appears twice, the later line wins.
@@ -174,56 +171,56 @@ Public Class FormNastavitve
                     My.Settings.KodaStojisce = s2
                     ' The text box must be updated as well, because Closing copies the text boxes
                     ' back into the settings.
-                    TextBoxStoj.Text = s2.ToString
+                    TextBoxStoj.Text = s2
                 End If
 
                 If s1 = "KodaStojisceInfo" Then
                     My.Settings.KodaStojisceInfo = s2
-                    TextBoxStojInfo.Text = s2.ToString
+                    TextBoxStojInfo.Text = s2
                 End If
 
                 If s1 = "KodaStojisceOri" Then
                     My.Settings.KodaStojisceOri = s2
-                    TextBoxOriHz.Text = s2.ToString
+                    TextBoxOriHz.Text = s2
                 End If
 
                 If s1 = "KodaQuickSet" Then
                     My.Settings.KodaQuickSet = s2
-                    TextBoxQuickSet.Text = s2.ToString
+                    TextBoxQuickSet.Text = s2
                 End If
 
                 If s1 = "KodaSetAzi" Then
                     My.Settings.KodaSetAzi = s2
-                    TextBoxSetAzi.Text = s2.ToString
+                    TextBoxSetAzi.Text = s2
                 End If
 
                 If s1 = "KodaResection" Then
                     My.Settings.KodaResection = s2
-                    TextBoxRes.Text = s2.ToString
+                    TextBoxRes.Text = s2
                 End If
 
                 If s1 = "KodaFreeStation" Then
                     My.Settings.KodaFreeStation = s2
-                    TextBoxFree.Text = s2.ToString
+                    TextBoxFree.Text = s2
                 End If
 
                 If s1 = "KodaOriHtTrans" Then
                     My.Settings.KodaOriHtTrans = s2
-                    TextBoxOriHt.Text = s2.ToString
+                    TextBoxOriHt.Text = s2
                 End If
 
                 If s1 = "KodaMeasOri" Then
                     My.Settings.KodaMeasOri = s2
-                    TextBoxMeasOri.Text = s2.ToString
+                    TextBoxMeasOri.Text = s2
                 End If
 
                 If s1 = "KodaMeas" Then
                     My.Settings.KodaMeas = s2
-                    TextBoxMeas.Text = s2.ToString
+                    TextBoxMeas.Text = s2
                 End If
                 If s1 = "KodaUserImport" Then
                     My.Settings.KodaUserImport = s2
-                    TextBoxImport.Text = s2.ToString
+                    TextBoxImport.Text = s2
                 End If
 
             End While
@@ -262,16 +259,16 @@ Public Class FormNastavitve
         My.Settings.KodaUserImport = "99"
         My.Settings.Save()
 
-        TextBoxStoj.Text = My.Settings.KodaStojisce.ToString
-        TextBoxStojInfo.Text = My.Settings.KodaStojisceInfo.ToString
-        TextBoxOriHz.Text = My.Settings.KodaStojisceOri.ToString
-        TextBoxQuickSet.Text = My.Settings.KodaQuickSet.ToString
-        TextBoxSetAzi.Text = My.Settings.KodaSetAzi.ToString
-        TextBoxRes.Text = My.Settings.KodaResection.ToString
-        TextBoxFree.Text = My.Settings.KodaFreeStation.ToString
-        TextBoxOriHt.Text = My.Settings.KodaOriHtTrans.ToString
-        TextBoxMeasOri.Text = My.Settings.KodaMeasOri.ToString
-        TextBoxMeas.Text = My.Settings.KodaMeas.ToString
-        TextBoxImport.Text = My.Settings.KodaUserImport.ToString
+        TextBoxStoj.Text = My.Settings.KodaStojisce
+        TextBoxStojInfo.Text = My.Settings.KodaStojisceInfo
+        TextBoxOriHz.Text = My.Settings.KodaStojisceOri
+        TextBoxQuickSet.Text = My.Settings.KodaQuickSet
+        TextBoxSetAzi.Text = My.Settings.KodaSetAzi
+        TextBoxRes.Text = My.Settings.KodaResection
+        TextBoxFree.Text = My.Settings.KodaFreeStation
+        TextBoxOriHt.Text = My.Settings.KodaOriHtTrans
+        TextBoxMeasOri.Text = My.Settings.KodaMeasOri
+        TextBoxMeas.Text = My.Settings.KodaMeas
+        TextBoxImport.Text = My.Settings.KodaUserImport
     End Sub
 End Class
