@@ -60,8 +60,8 @@ Public Class FormIzracunMeasure
         Dim gN As Single
         Dim fromX As Single = 130
         Dim fromY As Single = 130
-        gE = iE + 130
-        gN = 130 - [iN]
+        gE = iE + fromX
+        gN = fromY - [iN]
 
         g.DrawLine(Pens.DarkBlue, New Point(CInt(fromX), CInt(fromY)), New Point(CInt(gE), CInt(gN)))
         g.DrawRectangle(Pens.Gray, 10, 10, 240, 240)
